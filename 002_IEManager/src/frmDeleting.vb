@@ -1,0 +1,114 @@
+Imports Microsoft.Win32
+
+Public Class frmDeleting
+    Public Shared objFrmAddons As frmPlugin
+    Private listView1 As ListView
+
+    Private SubKeyName As String
+    Private EndSubKeyName As String
+    Private keyName2 As String
+    Private keyName2_1 As String
+
+    Public Sub New(ByVal listViewName As ListView, ByVal SubKeyName As String, ByVal EndSubKeyName As String, ByVal CLSName As String, ByVal FileName As String)
+
+        ' 디자이너에서 이 호출이 필요합니다.
+        InitializeComponent()
+
+        ' InitializeComponent() 호출 뒤에 초기화 코드를 추가하십시오.
+        listView1 = listViewName
+        Me.SubKeyName = SubKeyName
+        Me.EndSubKeyName = EndSubKeyName
+        ' CLSName is kept as keyName2 and FileName as keyName2_1.
+        Me.keyName2 = CLSName
+        Me.keyName2_1 = FileName
+    End Sub
+
+    Private Sub frmDeleting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim lvName As String = Me.listView1.Name
+        Select Case lvName
+
+            ' These lists allow registry removal only. Both file options are disabled, and
+            ' rbDelReg starts checked.
+            Case "ListView1", "ListView5", "ListView8"
+                rbDelRegAndFile.Enabled = False
+                chkUnDll.Enabled = False
+        End Select
+    End Sub
+
+    Private Sub btnXOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnXOK.Click
+        Dim lvName As String = Me.listView1.Name
+        ' The list view's designer Name picks which registry keys are removed. A Name matching no
+        ' case removes nothing from the registry, but DeleteFile still runs.
+        Select Case lvName
+
+            Case "ListView1"
+                'This code deletes all the entries under the HKEY_CURRENT_USER
+                GlobalClass.DeleteSubKeys(Registry.CurrentUser, SubKeyName + "\" + EndSubKeyName, "")
+
+                'Deletes all the entries under the HKEY_LOCAL_MACHINE
+                GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName + "\" + EndSubKeyName, "")
+                'Deletes all the CLSID entries under the HKEY_LOCAL_MACHINE
+                GlobalClass.DeleteSubKeys(Registry.LocalMachine, "SOFTWARE\Classes\CLSID\" + keyName2, "")
+                'Deletes all the entries under the HKEY_CLASSES_ROOT
+                GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + keyName2, "")
+            Case "ListView2"
+                'Deletes all the entries under the HKEY_LOCAL_MACHINE
+                GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName + "\" + EndSubKeyName, "")
+                'Deletes all the entries under the HKEY_CLASSES_ROOT
+                GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + keyName2, "")
+            ' Here EndSubKeyName is passed as the separate third argument instead of being joined
+            ' onto the path.
+            Case "ListView3"
+                'Delete Key
+                GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName, EndSubKeyName)
+                'Delete KeyName2 of HKEY_CLASSES_ROOT
+                GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + keyName2, "")
+            Case "ListView4"
+                'Deletes all the entries under the HKEY_CLASSES_ROOT
+                GlobalClass.DeleteSubKeys(Registry.ClassesRoot, SubKeyName + "\" + EndSubKeyName, "")
+            Case "ListView5"
+                'Deletes all the entries under the HKEY_LOCAL_MACHINE
+                GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName + "\" + EndSubKeyName, "")
+            Case "ListView6"
+                GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName + "\" + EndSubKeyName, "")
+            Case "ListView8"
+                ' This list joins keyName2 (the CLSName argument) onto the path, not
+                ' EndSubKeyName.
+                GlobalClass.DeleteSubKeys(Registry.CurrentUser, SubKeyName + "\" + keyName2, "")
+        End Select
+
+        DeleteFile()
+
+        ' 전역변수 초기화
+        GlobalClass.IsActiveCrurrKey = True
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' An empty keyName2_1 means no file action. The checkbox and the radio button are checked
+    ''' separately, so with both selected the rename runs before the delete.
+    ''' </summary>
+    Private Sub DeleteFile()
+        If chkUnDll.Checked Then
+            If Me.keyName2_1 <> "" Then
+                GlobalClass.ReNameDLLFile(Me.keyName2_1)
+            End If
+        End If
+        Application.DoEvents()
+
+        If rbDelRegAndFile.Checked Then
+            If Me.keyName2_1 <> "" Then
+                ' Delete failures are swallowed so the dialog still closes.
+                Try
+                    GlobalClass.DeleteDLLFile(Me.keyName2_1)
+                Catch ex As Exception
+
+                End Try
+            End If
+        End If
+    End Sub
+
+    Private Sub btnXCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnXCancel.Click
+        Me.Close()
+    End Sub
+End Class
