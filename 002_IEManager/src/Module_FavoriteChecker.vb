@@ -22,38 +22,38 @@ Module Module_FavoriteChecker
     ''' </summary>
     Public Property FCTimeout_ms As Integer
         Get
-            Return MyClsREG_DWORD.GetRegValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCTimeout_ms", 15000)
+            Return OperateRegistry.REG_DWORD_GetValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCTimeout_ms", 15000)
         End Get
         Set(value As Integer)
-            MyClsREG_DWORD.SetRegValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCTimeout_ms", value, -2)
+            OperateRegistry.REG_DWORD_SetValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCTimeout_ms", value, -2)
         End Set
     End Property
 
     Public Property FCThreadNumber As Integer
         Get
-            Return MyClsREG_DWORD.GetRegValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCThreadNumber", 5)
+            Return OperateRegistry.REG_DWORD_GetValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCThreadNumber", 5)
         End Get
         Set(value As Integer)
-            MyClsREG_DWORD.SetRegValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCThreadNumber", value, -2)
+            OperateRegistry.REG_DWORD_SetValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCThreadNumber", value, -2)
         End Set
     End Property
 
     Public Property FCCheckInvalidTimes As Integer
         Get
-            Return MyClsREG_DWORD.GetRegValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCCheckInvalidTimes", 3)
+            Return OperateRegistry.REG_DWORD_GetValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCCheckInvalidTimes", 3)
         End Get
         Set(value As Integer)
-            MyClsREG_DWORD.SetRegValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCCheckInvalidTimes", value, -2)
+            OperateRegistry.REG_DWORD_SetValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCCheckInvalidTimes", value, -2)
         End Set
     End Property
 
 
     Public Property FCDeleteType As EnumDeleteType
         Get
-            Return MyClsREG_DWORD.GetRegValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCDeleteType", EnumDeleteType.RecycleBin)
+            Return OperateRegistry.REG_DWORD_GetValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCDeleteType", EnumDeleteType.RecycleBin)
         End Get
         Set(value As EnumDeleteType)
-            MyClsREG_DWORD.SetRegValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCDeleteType", value, -2)
+            OperateRegistry.REG_DWORD_SetValue(Microsoft.Win32.Registry.CurrentUser, STRegLocation, "FCDeleteType", value, -2)
         End Set
     End Property
 

@@ -1,7 +1,7 @@
 Imports System.Security.Cryptography
 Imports System.Runtime.InteropServices
 Imports Microsoft.Win32
-Imports W10MPCL.MyClsAccessXML
+Imports PCL.MyClsAccessXML
 Module Module_PluginBlocker
     Public Class AddonsImmunity
         Public Sub GetAddons(ByVal ListViewName As ListView)

@@ -52,6 +52,41 @@ Module Module_Property
             End If
         End Sub
 
+#Region "Repair"
+        ''' <summary>
+        ''' The Version value under HKLM\SOFTWARE\Microsoft\Internet Explorer.
+        ''' </summary>
+        Public Property IEVersion() As String
+            Get
+                Return OperateRegistry.REG_SZ_GetValue(LocalMachine, "SOFTWARE\Microsoft\Internet Explorer", "Version", "")
+            End Get
+            Set(ByVal value As String)
+                OperateRegistry.REG_SZ_SetValue(LocalMachine, "SOFTWARE\Microsoft\Internet Explorer", "Version", value, False)
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' True when the browser's Active Setup component has IsInstalled 0; setting it writes 0 or 1.
+        ''' </summary>
+        Public Property IENotIsInstalled() As Boolean
+            Get
+                Return OperateRegistry.REG_DWORD_Boolean_GetValue(LocalMachine, "SOFTWARE\Microsoft\Active Setup\Installed Components\{89820200-ECBD-11cf-8B85-00AA005B4383}", "IsInstalled", False, True)
+            End Get
+            Set(ByVal value As Boolean)
+                OperateRegistry.REG_DWORD_Boolean_SetValue(LocalMachine, "SOFTWARE\Microsoft\Active Setup\Installed Components\{89820200-ECBD-11cf-8B85-00AA005B4383}", "IsInstalled", value, False, True)
+            End Set
+        End Property
+
+        Public Property BlockXBM() As Boolean
+            Get
+                Return OperateRegistry.REG_DWORD_Boolean_GetValue(LocalMachine, "SOFTWARE\Microsoft\Internet Explorer\Security", "BlockXBM", False, False)
+            End Get
+            Set(ByVal value As Boolean)
+                OperateRegistry.REG_DWORD_Boolean_SetValue(LocalMachine, "SOFTWARE\Microsoft\Internet Explorer\Security", "BlockXBM", value, False, False)
+            End Set
+        End Property
+#End Region
+
 #Region "IE11 Options"
         ''' <summary>
         ''' The state is kept in a value whose name ends in _IEManager, as with the other suffixed

@@ -29,7 +29,7 @@ Public Class frmDeleting
 
             ' These lists allow registry removal only. Both file options are disabled, and
             ' rbDelReg starts checked.
-            Case "ListView1", "ListView5", "ListView8"
+            Case "livActiveX", "livButtons", "livContextMenu"
                 rbDelRegAndFile.Enabled = False
                 chkUnDll.Enabled = False
         End Select
@@ -41,7 +41,7 @@ Public Class frmDeleting
         ' case removes nothing from the registry, but DeleteFile still runs.
         Select Case lvName
 
-            Case "ListView1"
+            Case "livActiveX"
                 'This code deletes all the entries under the HKEY_CURRENT_USER
                 GlobalClass.DeleteSubKeys(Registry.CurrentUser, SubKeyName + "\" + EndSubKeyName, "")
 
@@ -51,27 +51,27 @@ Public Class frmDeleting
                 GlobalClass.DeleteSubKeys(Registry.LocalMachine, "SOFTWARE\Classes\CLSID\" + keyName2, "")
                 'Deletes all the entries under the HKEY_CLASSES_ROOT
                 GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + keyName2, "")
-            Case "ListView2"
+            Case "livBHOs"
                 'Deletes all the entries under the HKEY_LOCAL_MACHINE
                 GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName + "\" + EndSubKeyName, "")
                 'Deletes all the entries under the HKEY_CLASSES_ROOT
                 GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + keyName2, "")
             ' Here EndSubKeyName is passed as the separate third argument instead of being joined
             ' onto the path.
-            Case "ListView3"
+            Case "livToolbars"
                 'Delete Key
                 GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName, EndSubKeyName)
                 'Delete KeyName2 of HKEY_CLASSES_ROOT
                 GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + keyName2, "")
-            Case "ListView4"
+            Case "livBands"
                 'Deletes all the entries under the HKEY_CLASSES_ROOT
                 GlobalClass.DeleteSubKeys(Registry.ClassesRoot, SubKeyName + "\" + EndSubKeyName, "")
-            Case "ListView5"
+            Case "livButtons"
                 'Deletes all the entries under the HKEY_LOCAL_MACHINE
                 GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName + "\" + EndSubKeyName, "")
-            Case "ListView6"
+            Case "livMenus"
                 GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName + "\" + EndSubKeyName, "")
-            Case "ListView8"
+            Case "livContextMenu"
                 ' This list joins keyName2 (the CLSName argument) onto the path, not
                 ' EndSubKeyName.
                 GlobalClass.DeleteSubKeys(Registry.CurrentUser, SubKeyName + "\" + keyName2, "")

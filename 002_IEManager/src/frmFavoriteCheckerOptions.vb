@@ -4,19 +4,19 @@ Public Class frmFavoriteCheckerOptions
         Try
             ' Values outside 5000-30000 throw ArgumentOutOfRangeException; the empty Catch keeps
             ' the designer value of 15000.
-            nudTimeOut.Value = MySettingsProperty.FavoriteCheckerTimerOut
+            nudTimeOut.Value = FCTimeout_ms
         Catch ex As Exception
 
         End Try
         Try
             ' Stored values outside 1-20 throw, leaving the designer value of 5.
-            nudThreadNumber.Value = MySettingsProperty.FavoriteCheckThreadNumber
+            nudThreadNumber.Value = FCThreadNumber
         Catch ex As Exception
 
         End Try
         Try
             ' Any other stored type selects radDelToFav.
-            If MySettingsProperty.FavoriteMovePathType = MySettingsProperty.cFavMoveType.cRecycleBin Then
+            If FCDeleteType = EnumDeleteType.RecycleBin Then
                 radRecycleBin.Checked = True
             Else
                 radDelToFav.Checked = True
@@ -27,12 +27,12 @@ Public Class frmFavoriteCheckerOptions
     End Sub
 
     Private Sub btnXOK_Click(sender As Object, e As EventArgs) Handles btnXOK.Click
-        MySettingsProperty.FavoriteCheckerTimerOut = CInt(nudTimeOut.Value)
-        MySettingsProperty.FavoriteCheckThreadNumber = CInt(nudThreadNumber.Value)
+        FCTimeout_ms = CInt(nudTimeOut.Value)
+        FCThreadNumber = CInt(nudThreadNumber.Value)
         If radRecycleBin.Checked Then
-            MySettingsProperty.FavoriteMovePathType = MySettingsProperty.cFavMoveType.cRecycleBin
+            FCDeleteType = EnumDeleteType.RecycleBin
         Else
-            MySettingsProperty.FavoriteMovePathType = MySettingsProperty.cFavMoveType.cDeleteto
+            FCDeleteType = EnumDeleteType.InvalidURLDir
         End If
         Close()
     End Sub

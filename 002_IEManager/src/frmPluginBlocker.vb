@@ -1,13 +1,13 @@
 Imports DevComponents.DotNetBar
 Imports IEManager.Resources
 Imports W7MPCL.ShowHelpTip
-Imports W7MPCL.clsListViewItemSorter
+Imports PCL.clsListViewItemSorter
 Public Class frmPluginBlocker
-    Dim di As ListViewLoaderModule.XmlListViewLoader = New ListViewLoaderModule.XmlListViewLoader
+    Dim di As Module4.AddonsImmunity = New Module4.AddonsImmunity
 
     Private Sub frmPluginBlocker_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         W7MPCL.DPI.SetListViewColumnWidth(Me.PluginList)
-        di.FillListView(Me.PluginList)
+        di.GetAddons(Me.PluginList)
         ' Runs after the list is filled because the count reads each item's Tag, and sets the
         ' label at load rather than only on a tab change.
         TabControl1_SelectedTabChanged(CategoryTabs.SelectedTab)
@@ -45,7 +45,7 @@ Public Class frmPluginBlocker
                     Try
                         ' SubItems(1) is the CLSID column, so the blocked state is stored per
                         ' CLSID. If this throws, that item keeps its old status text and Tag.
-                        PluginStateStore.PluginBlocked(iitm.SubItems(1).Text) = iitm.Checked
+                        DisableActiveX(iitm.SubItems(1).Text) = iitm.Checked
                         If iitm.Checked Then
                             iitm.SubItems(2).Text = "Blocked"
                             ' The Tag mirrors the status text, and the count reads the Tag rather

@@ -56,6 +56,7 @@ Partial Public Class frmProperty
     Friend WithEvents HeaderPanel As System.Windows.Forms.Panel
     Friend WithEvents HelpLink As System.Windows.Forms.LinkLabel
     Friend WithEvents WebsiteLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents ResetLinkLabel As System.Windows.Forms.LinkLabel
     Friend WithEvents GeneralGroup As System.Windows.Forms.GroupBox
     Friend WithEvents EnableCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents ShowTipsCheckBox As System.Windows.Forms.CheckBox
@@ -71,8 +72,14 @@ Partial Public Class frmProperty
     Friend WithEvents DeleteButton As System.Windows.Forms.Button
     Friend WithEvents AddButton As System.Windows.Forms.Button
     Friend WithEvents EditButton As System.Windows.Forms.Button
+    Friend WithEvents NewItemButton As System.Windows.Forms.Button
+    Friend WithEvents ClearItemsButton As System.Windows.Forms.Button
     Friend WithEvents ItemsListView As System.Windows.Forms.ListView
     Friend WithEvents NameColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lvwAdvancedSecurity As System.Windows.Forms.ListView
+    Friend WithEvents SecurityColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lvwAdvancedMultimedia As System.Windows.Forms.ListView
+    Friend WithEvents MultimediaColumn As System.Windows.Forms.ColumnHeader
     Friend WithEvents TitleLabel As System.Windows.Forms.Label
     Friend WithEvents PathTextBox As System.Windows.Forms.TextBox
     Friend WithEvents PathLabel As System.Windows.Forms.Label

@@ -39,12 +39,12 @@ Partial Public Class frmProperty
             ToolsTab.Visible = False
             LogTab.Visible = False
             NetworkTab.Visible = False
-            Version10Tab1.Visible = False
-            Version10Tab2.Visible = False
-            Version10Tab3.Visible = False
-            Version11Tab1.Visible = False
-            Version11Tab2.Visible = False
-            Version11Tab3.Visible = False
+            TIIE10Property1.Visible = False
+            TIIE10Property2.Visible = False
+            TIIE10Property3.Visible = False
+            TIIE11Property1.Visible = False
+            TIIE11Property2.Visible = False
+            TIIE11Property3.Visible = False
             Call LoadSettingsToControls()
             Call LoadOptionCheckboxes()
             Call LoadFeatureCheckboxes()
@@ -52,12 +52,12 @@ Partial Public Class frmProperty
             GeneralTab.Visible = False
             AdvancedTab.Visible = False
             DisplayTab.Visible = False
-            Version10Tab1.Visible = False
-            Version10Tab2.Visible = False
-            Version10Tab3.Visible = False
-            Version11Tab1.Visible = False
-            Version11Tab2.Visible = False
-            Version11Tab3.Visible = False
+            TIIE10Property1.Visible = False
+            TIIE10Property2.Visible = False
+            TIIE10Property3.Visible = False
+            TIIE11Property1.Visible = False
+            TIIE11Property2.Visible = False
+            TIIE11Property3.Visible = False
             Call LoadToolsSettings()
             Call LoadLogSettings()
             Call LoadNetworkSettings()
@@ -68,9 +68,9 @@ Partial Public Class frmProperty
             ToolsTab.Visible = False
             LogTab.Visible = False
             NetworkTab.Visible = False
-            Version11Tab1.Visible = False
-            Version11Tab2.Visible = False
-            Version11Tab3.Visible = False
+            TIIE11Property1.Visible = False
+            TIIE11Property2.Visible = False
+            TIIE11Property3.Visible = False
             Call LoadVersion10Tab1Settings()
             Call LoadVersion10Tab2Settings()
             Call LoadVersion10Tab3Settings()
@@ -81,9 +81,9 @@ Partial Public Class frmProperty
             ToolsTab.Visible = False
             LogTab.Visible = False
             NetworkTab.Visible = False
-            Version10Tab1.Visible = False
-            Version10Tab2.Visible = False
-            Version10Tab3.Visible = False
+            TIIE10Property1.Visible = False
+            TIIE10Property2.Visible = False
+            TIIE10Property3.Visible = False
             Call LoadVersion11Tab1Settings()
             Call LoadVersion11Tab2Settings()
             Call LoadVersion11Tab3Settings()
@@ -163,7 +163,7 @@ Partial Public Class frmProperty
         OptionsGroup.Enabled = Not CType(sender, CheckBox).Checked
     End Sub
 
-    Private Sub OnHelpLinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles HelpLinkLabel.LinkClicked
+    Private Sub OnHelpLinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles HelpLink.LinkClicked
         _settingsStore.ShowHelp()
     End Sub
 
@@ -199,7 +199,7 @@ Partial Public Class frmProperty
     End Sub
 
     Private Sub OnDeleteItemClick(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyButton.Click
-        ListViewMoveToNext.DeleteMoveToNext(ItemsListView)
+        PCL.ListViewMoveToNext.DeleteMoveToNext(ItemsListView)
     End Sub
 
     Private Sub OnAddItemClick(ByVal sender As Object, ByVal e As EventArgs) Handles NewItemButton.Click
@@ -346,6 +346,93 @@ Partial Public Class frmProperty
 
     Private Sub OnTertiaryToggleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck5.CheckedChanged
         OptionCheck6.Enabled = Not CType(sender, CheckBox).Checked
+    End Sub
+#End Region
+#Region "Version groups"
+    ''' <summary>
+    ''' The browser options that the other version groups show; each of their check boxes names in
+    ''' its Tag the MyClsIE property it stands for.
+    ''' </summary>
+    Private ReadOnly _browserOptions As New MyClsIE
+
+    Private Sub LoadToolsSettings()
+        LoadBrowserOptions(ToolsTabPanel)
+    End Sub
+
+    Private Sub LoadLogSettings()
+        LoadBrowserOptions(LogTabPanel)
+    End Sub
+
+    Private Sub LoadNetworkSettings()
+        LoadBrowserOptions(NetworkTabPanel)
+    End Sub
+
+    Private Sub LoadVersion10Tab1Settings()
+        LoadBrowserOptions(TabCPIE10Property1)
+    End Sub
+
+    Private Sub LoadVersion10Tab2Settings()
+        LoadBrowserOptions(TabCPIE10Property2)
+    End Sub
+
+    Private Sub LoadVersion10Tab3Settings()
+        LoadBrowserOptions(TabCPIE10Property3)
+    End Sub
+
+    Private Sub LoadVersion11Tab1Settings()
+        LoadBrowserOptions(TabCPIE11Property1)
+    End Sub
+
+    Private Sub LoadVersion11Tab2Settings()
+        LoadBrowserOptions(TabCPIE11Property2)
+    End Sub
+
+    Private Sub LoadVersion11Tab3Settings()
+        LoadBrowserOptions(TabCPIE11Property3)
+    End Sub
+
+    Private Sub LoadBrowserOptions(ByVal tabPanel As Control)
+        For Each box As CheckBox In tabPanel.Controls.OfType(Of CheckBox)()
+            box.Checked = CallByName(_browserOptions, CStr(box.Tag), CallType.Get)
+        Next
+    End Sub
+
+    Private Sub SaveBrowserOptions(ByVal ParamArray tabPanels() As Control)
+        For Each tabPanel As Control In tabPanels
+            For Each box As CheckBox In tabPanel.Controls.OfType(Of CheckBox)()
+                CallByName(_browserOptions, CStr(box.Tag), CallType.Let, box.Checked)
+            Next
+        Next
+    End Sub
+#End Region
+#Region "Save and recover"
+    ''' <summary>
+    ''' Stores the shown version group's settings.
+    ''' </summary>
+    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnXSaveProperty.Click
+        Select Case CDbl(_downloadPath)
+            Case 8
+                SaveControlsToSettings()
+                SaveOptionCheckboxes()
+                SaveFeatureCheckboxes()
+            Case 9
+                SaveBrowserOptions(ToolsTabPanel, LogTabPanel, NetworkTabPanel)
+            Case 10
+                SaveBrowserOptions(TabCPIE10Property1, TabCPIE10Property2, TabCPIE10Property3)
+            Case 11
+                SaveBrowserOptions(TabCPIE11Property1, TabCPIE11Property2, TabCPIE11Property3)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Clears and stores the first group's settings.
+    ''' </summary>
+    Private Sub OnRecoverClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnXRecoverProperty.Click
+        If CDbl(_downloadPath) = 8 Then
+            ResetForm()
+            ResetOptionCheckboxes()
+            ResetFeatureCheckboxes()
+        End If
     End Sub
 #End Region
 End Class

@@ -1,6 +1,6 @@
 Public Class frmRepair
     Inherits System.Windows.Forms.Form
-    Dim ObjMyClsIE As New Module2.MyClsIE
+    Dim ObjMyClsIE As New Module_Property.MyClsIE
 
     Private Sub frmRepair_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         initFix1()
@@ -186,7 +186,7 @@ Public Class frmRepair
     Private Sub btnFixFormSuggest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFixFormSuggest.Click
         Try
             ' Any exception from the fix is shown as a failed repair.
-            FixNotSaveFormPassword()
+            ObjMyClsIE.FixNotSaveFormPassword()
             MessageBox.Show("Repair successfully and taken effect!", "Finish", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("Repair unsuccessfully!", "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)

@@ -10,12 +10,12 @@ Public Class XmlListViewLoader
             ' message.
             Select Case targetListView.Name
                 Case "SetUpDMZones"
-                    table = W7MPCL.MyClsAccessXML.XMLRead2(Application.StartupPath & "\SetupFiles\FileCreationSetting.xml", "SetUpDMZones")
+                    table = PCL.MyClsAccessXML.XMLRead2(Application.StartupPath & "\SetupFiles\FileCreationSetting.xml", "SetUpDMZones")
                     For Each row In table.Rows
                         item = New ListViewItem
                         item.Text = row(0).ToString
                         item.SubItems.Add(row(1).ToString)
-                        If PluginStateStore.IsConnected(row(1).ToString) Then
+                        If DisableActiveX(row(1).ToString) Then
                             item.SubItems.Add("Connected")
                             item.Checked = True
                             item.ForeColor = System.Drawing.Color.Green
