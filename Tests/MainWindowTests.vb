@@ -1,5 +1,8 @@
 Imports IEManager
 
+' The tests share one UI thread, the registry and the program's folder, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class MainWindowTests
 
     ''' <summary>
