@@ -61,6 +61,7 @@ Public Class frmPluginBlocker
                     End Try
                 Next
             End If
+            TabControl1_SelectedTabChanged(Me.CategoryTabs.SelectedTab)
         End If
         ' Shown even when the list is empty or another tab is selected.
         MessageBox.Show("Done Processing.", My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
