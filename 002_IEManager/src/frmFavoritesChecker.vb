@@ -20,6 +20,8 @@ Public Class frmFavoritesChecker
             Favorites.GetAllFavFiles(livFavorites, ImageList1, "*.url", lblStatus)
             If livFavorites.Items.Count = 0 Then lblStatus.Text = "No favorites were found."
         Catch ex As Exception
+            ' GetAllFavFiles left the list in BeginUpdate: end it, or the list stops drawing.
+            livFavorites.EndUpdate()
             lblStatus.Text = ex.Message
         End Try
     End Sub
