@@ -564,9 +564,9 @@ Partial Class frmPlugin
         '
         Me.btnDisableEnable.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnDisableEnable.ColorTable = DevComponents.DotNetBar.eButtonColor.BlueOrb
-        Me.btnDisableEnable.Location = New System.Drawing.Point(453, 481)
+        Me.btnDisableEnable.Location = New System.Drawing.Point(433, 481)
         Me.btnDisableEnable.Name = "btnDisableEnable"
-        Me.btnDisableEnable.Size = New System.Drawing.Size(100, 29)
+        Me.btnDisableEnable.Size = New System.Drawing.Size(120, 29)
         Me.btnDisableEnable.Style = DevComponents.DotNetBar.eDotNetBarStyle.Windows7
         Me.btnDisableEnable.TabIndex = 2
         Me.btnDisableEnable.Text = "Enable/Disable"

@@ -32,6 +32,12 @@ Public Class frmPlugin
         If list.SelectedItems.Count = 0 Then Exit Sub
         Try
             SetDisableOrEnable(list)
+            ' SetDisableOrEnable renames the key (the value, for toolbars) between CLSID and "-" & CLSID
+            ' but leaves the stored-key column, which the delete button hands on.
+            If list IsNot livActiveX AndAlso list IsNot livContextMenu Then
+                Dim row As ListViewItem = list.SelectedItems(0)
+                row.SubItems(4).Text = If(row.SubItems(4).Text.StartsWith("-"), row.Text, "-" & row.Text)
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, AppTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
