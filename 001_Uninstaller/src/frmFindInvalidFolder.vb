@@ -47,7 +47,7 @@ Public Class frmFindInvalidFolder
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Dim i As Integer
         Dim pgr As New ProgressDialog
-        Dim checkedItems = livInvalidProgramFilesDir.CheckedItems
+        Dim checkedItems = livInvalidProgramFilesDir.CheckedItems.Cast(Of ListViewItem).ToList()
         ' Answering No returns before any folder or list item is touched.
         If MessageBox.Show("Are you sure want to delete selected entries to Recycle Bin?", "Confirm Deletion", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Return
         pgr.ProgressAnimation = ProgressDialog.StandardProgressAnimations.Recycle
@@ -65,7 +65,6 @@ Public Class frmFindInvalidFolder
                 ShellDelToRecycled(eff.Text, False)
             Catch : End Try
             eff.Remove()
-            ListViewMoveToNext.DeleteMoveToNext(livInvalidProgramFilesDir)
             i += 1
             ' Keeps the progress dialog painting and its cancel button responsive during the loop.
             Application.DoEvents()
