@@ -31,19 +31,6 @@ Public Class HostsTests
         Return list.Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))).ToArray()
     End Function
 
-    ''' <summary>Closes each MessageBox that opens while the returned timer runs, noting its caption.</summary>
-    Private Shared Function CloseMessageBoxes(ByVal captions As List(Of String)) As Timer
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                       captions.Add(box.Text)
-                                       box.Close()
-                                   Next
-                               End Sub
-        timer.Start()
-        Return timer
-    End Function
-
     <Fact>
     Public Sub PageListsEntriesAndSaveReadsBackTheSame()
         Dim listed As String() = {"127.0.0.1|localhost|是", "10.0.0.1|tab.example|是", "300.1.1.1|bad.example|否"}
@@ -59,14 +46,12 @@ Public Class HostsTests
 
     <Fact>
     Public Sub EditDialogOkRejectsAnInvalidIpAddsAndChangesRows()
-        Dim captions As New List(Of String)
         frmEditHosts.objFrmMain = page
-        Using timer As Timer = CloseMessageBoxes(captions), dialog As New frmEditHosts("", "", True)
+        Using dialog As New frmEditHosts("", "", True)
             dialog.Show()
             dialog.txtIP.Text = "256.0.0.1"
             dialog.txtHost.Text = "new.example"
-            dialog.btnOK.PerformClick()
-            Assert.Equal({"错误"}, captions)
+            Assert.Equal({"错误"}, CloseDialogs(AddressOf dialog.btnOK.PerformClick))
             Assert.Equal(3, page.livHosts.Items.Count)
             dialog.txtIP.Text = "10.0.0.2"
             dialog.btnOK.PerformClick()
@@ -85,11 +70,9 @@ Public Class HostsTests
     <Fact>
     Public Sub GetIpResolvesLocalhostWhenThisMachineHasANetwork()
         Dim online As Boolean = NetworkInterface.GetAllNetworkInterfaces().Any(Function(n) n.NetworkInterfaceType <> NetworkInterfaceType.Loopback AndAlso n.OperationalStatus <> OperationalStatus.Down AndAlso n.GetIPProperties().UnicastAddresses.Count > 0)
-        Dim captions As New List(Of String)
-        Using timer As Timer = CloseMessageBoxes(captions), dialog As New frmEditHosts("", "localhost", False)
+        Using dialog As New frmEditHosts("", "localhost", False)
             dialog.Show()
-            dialog.btnGetIP.PerformClick()
-            Assert.Equal({If(online, "完成", "连接错误")}, captions)
+            Assert.Equal({If(online, "完成", "连接错误")}, CloseDialogs(AddressOf dialog.btnGetIP.PerformClick))
             Assert.True(If(online, Net.IPAddress.IsLoopback(Net.IPAddress.Parse(dialog.txtIP.Text)), dialog.txtIP.Text = ""), dialog.txtIP.Text)
         End Using
     End Sub

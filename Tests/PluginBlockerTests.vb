@@ -6,25 +6,6 @@ Public Class PluginBlockerTests
     Private Const A As String = "{5A1B0001-0000-4000-8000-000000000059}"
     Private Const B As String = "{5A1B0002-0000-4000-8000-000000000059}"
 
-    ''' <summary>
-    ''' Runs click while a timer closes each modal window it opens (Mono's MessageBox is a modal
-    ''' Form); returns their captions.
-    ''' </summary>
-    Private Shared Function CloseDialogs(click As Action) As List(Of String)
-        Dim captions As New List(Of String)
-        Using t As New Timer With {.Interval = 50}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                       captions.Add(f.Text)
-                                       f.Close()
-                                   Next
-                               End Sub
-            t.Start()
-            click()
-        End Using
-        Return captions
-    End Function
-
     Private Shared Function Flags(clsid As String) As Object
         Using k As RegistryKey = Registry.LocalMachine.OpenSubKey(Compat & clsid)
             Return k?.GetValue("Compatibility Flags")

@@ -5,25 +5,6 @@ Public Class RepairTests
     Private Const IE As String = "SOFTWARE\Microsoft\Internet Explorer"
     Private Const Setup As String = "SOFTWARE\Microsoft\Active Setup\Installed Components\{89820200-ECBD-11cf-8B85-00AA005B4383}"
 
-    ''' <summary>
-    ''' Runs click while a timer closes each modal window it opens (Mono's MessageBox is a modal
-    ''' Form); returns their captions.
-    ''' </summary>
-    Private Shared Function CloseDialogs(click As Action) As List(Of String)
-        Dim captions As New List(Of String)
-        Using t As New Timer With {.Interval = 50}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                       captions.Add(f.Text)
-                                       f.Close()
-                                   Next
-                               End Sub
-            t.Start()
-            click()
-        End Using
-        Return captions
-    End Function
-
     Private Shared Function Shown(Optional secondTab As Boolean = False) As frmRepair
         Dim page As New frmRepair
         page.Show()
