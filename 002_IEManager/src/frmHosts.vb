@@ -15,7 +15,6 @@ Public Class frmHosts
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        frmEditHosts.objFrmMain = Me
         Using dialog As New frmEditHosts("", "", True)
             dialog.ShowDialog(Me)
         End Using
@@ -23,7 +22,6 @@ Public Class frmHosts
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If livHosts.SelectedItems.Count = 0 Then Exit Sub
-        frmEditHosts.objFrmMain = Me
         Using dialog As New frmEditHosts(livHosts.SelectedItems(0).Text, livHosts.SelectedItems(0).SubItems(1).Text, False)
             dialog.ShowDialog(Me)
         End Using

@@ -12,11 +12,11 @@ Namespace Resources.Settings
         Private ReadOnly _key As String = "Software\" & My.Application.Info.CompanyName & "\" & My.Application.Info.Title & "\Preferences"
 
         ''' <summary>
-        ''' The browser's version, from the same value as MyClsIE.IEVersion.
+        ''' The browser's version, as MyClsIE reads it.
         ''' </summary>
         Public ReadOnly Property OSVersion() As String
             Get
-                Return OperateRegistry.REG_SZ_GetValue(Registry.LocalMachine, "SOFTWARE\Microsoft\Internet Explorer", "Version", "")
+                Return New MyClsIE().IEVersion
             End Get
         End Property
 
