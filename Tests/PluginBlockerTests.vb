@@ -14,7 +14,7 @@ Public Class PluginBlockerTests
 
     ''' <summary>
     ''' The page lists the ForeignNormal rows of Addons.xml, checked by their stored state; Save
-    ''' stores each row's check and the count follows it.
+    ''' stores each row's check and the count follows it, from the stored state at load on.
     ''' </summary>
     <Fact>
     Public Sub PageListsForeignRowsAndSavesBlockedState()
@@ -28,6 +28,7 @@ Public Class PluginBlockerTests
             page.Show()
             Dim rows As ListView.ListViewItemCollection = page.PluginList.Items
             Assert.Equal({"One|True", "Two|False"}, rows.Cast(Of ListViewItem).Select(Function(r) r.Text & "|" & r.Checked))
+            Assert.Equal("A total of 2 items were found, of which 1 are set to be blocked from running.", page.CountsLabel.Text)
 
             rows(1).Checked = True
             Assert.Single(CloseDialogs(AddressOf page.SaveButton.PerformClick))

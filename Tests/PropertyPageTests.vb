@@ -101,7 +101,8 @@ Public Class PropertyPageTests
 
     ''' <summary>
     ''' The other version groups never show here (their names are hidden strings), so their loaders
-    ''' are run directly: each check box must read the MyClsIE option its Tag names.
+    ''' are run directly: each check box must read the MyClsIE option its Tag names, and a box saved
+    ''' ticked must load back ticked.
     ''' </summary>
     <Fact>
     Public Sub VersionGroupLoadersReadTheBrowserOptions()
@@ -113,6 +114,11 @@ Public Class PropertyPageTests
         Next
         Assert.True(page.chkIE9NoBrowserContextMenu.Checked And page.chkIE10LinksBandEnabled.Checked And page.chkIE11NoBrowserContextMenu.Checked)
         Assert.False(page.chkIE11DisableChangeHP.Checked)
+        page.chkIE11NotNotifyDownloadComplete.Checked = True
+        GetType(frmProperty).GetMethod("SaveBrowserOptions", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {New Control() {page.TabCPIE11Property2}})
+        page.chkIE11NotNotifyDownloadComplete.Checked = False
+        GetType(frmProperty).GetMethod("LoadVersion11Tab2Settings", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, Nothing)
+        Assert.True(page.chkIE11NotNotifyDownloadComplete.Checked)
         browser.IE11NoBrowserContextMenu = False
         browser.IE11LinksBandEnabled = False
     End Sub

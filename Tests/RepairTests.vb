@@ -18,8 +18,12 @@ Public Class RepairTests
 
     <Fact>
     Public Sub PageShowsStoredVersionAndWritesTheChosenOne()
-        Registry.LocalMachine.CreateSubKey(IE).SetValue("Version", "6.0.2900.2180")
+        Registry.LocalMachine.CreateSubKey(IE).SetValue("Version", "11.0.9600.16384")
         Try
+            Using page As frmRepair = Shown()
+                Assert.Equal(page.cboIEVersion.Items.Count - 1, page.cboIEVersion.SelectedIndex)
+            End Using
+            Registry.LocalMachine.CreateSubKey(IE).SetValue("Version", "6.0.2900.2180")
             Using page As frmRepair = Shown()
                 Assert.Equal("6.0.2900.2180", page.txtIEVer.Text)
                 Assert.Equal("Internet Explorer 6 for Windows XP SP2", page.cboIEVersion.SelectedItem)

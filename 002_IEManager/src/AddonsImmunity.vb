@@ -27,6 +27,7 @@ Module Module4
                                 ListItem.SubItems.Add("已免疫")
                                 ListItem.Checked = True
                                 ListItem.ForeColor = Color.Green
+                                ListItem.Tag = "Blocked"
                             Else
                                 ListItem.SubItems.Add("未免疫")
                                 ListItem.Checked = False
@@ -44,6 +45,7 @@ Module Module4
                                 ListItem.SubItems.Add("已免疫")
                                 ListItem.Checked = True
                                 ListItem.ForeColor = Color.Green
+                                ListItem.Tag = "Blocked"
                             Else
                                 ListItem.SubItems.Add("未免疫")
                                 ListItem.Checked = False

@@ -205,7 +205,7 @@ Module Module_Property
         Public Property IE11DisableNotifyDownloadComplete() As Boolean
             Get
                 'HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Download
-                Dim key As String = OperateRegistry.REG_SZ_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Download", "DisableNotifyDownloadComplete_IEManager", "").ToLower
+                Dim key As String = OperateRegistry.REG_SZ_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Download", "DisableNotifyDownloadComplete_IEManager", "")
                 If key = "_IEManager" Then
                     Return True
                 Else
@@ -227,7 +227,7 @@ Module Module_Property
         Public Property IE11DisableCheckExeSignatures() As Boolean
             Get
                 'HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Download
-                Dim key As String = OperateRegistry.REG_SZ_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Download", "CheckExeSignatures_IEManager", "").ToLower
+                Dim key As String = OperateRegistry.REG_SZ_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Download", "CheckExeSignatures_IEManager", "")
                 If key = "_IEManager" Then
                     Return True
                 Else

@@ -40,7 +40,7 @@ Public Class frmRepair
             Case "5.5.4134.0600"
                 cboIEVersion.Text = "Internet Explorer 5.5"
             Case Else
-                cboIEVersion.Text = "Unkown"
+                cboIEVersion.Text = "未知"
         End Select
         If ObjMyClsIE.IENotIsInstalled = True Then
             btnIENotIsInstalled.Text = "Restore to installed status"
