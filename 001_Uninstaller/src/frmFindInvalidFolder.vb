@@ -60,11 +60,10 @@ Public Class frmFindInvalidFolder
                 pgr.Dispose() : Enabled = True : Return
             End If
             Try
-                ' Any failure is ignored, so the row below is removed even if the folder could not
-                ' be recycled.
+                ' A folder that could not be recycled keeps its row.
                 ShellDelToRecycled(eff.Text, False)
+                eff.Remove()
             Catch : End Try
-            eff.Remove()
             i += 1
             ' Keeps the progress dialog painting and its cancel button responsive during the loop.
             Application.DoEvents()
@@ -73,7 +72,7 @@ Public Class frmFindInvalidFolder
         Application.DoEvents()
         ' Brings this form back to the front after the progress dialog closes.
         Me.Activate()
-        ToolStripStatusLabel1.Text = "Selectd Folders have been removed!"
+        If livInvalidProgramFilesDir.CheckedItems.Count = 0 Then ToolStripStatusLabel1.Text = "Selectd Folders have been removed!"
         livInvalidProgramFilesDir_SelectedIndexChanged(Nothing, Nothing)
         proListView(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
     End Sub
