@@ -83,6 +83,12 @@ Public Class FavoritesTests
     End Sub
 
     <Fact>
+    Public Sub SecureLinkGivesItsHostName()
+        Dim toHost As MethodInfo = GetType(CheckFavorites).GetMethod("URLToHostName", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Assert.Equal("localhost", toHost.Invoke(New CheckFavorites(0, page, ""), {"https://localhost/index.html"}))
+    End Sub
+
+    <Fact>
     Public Sub OptionsSaveAndReloadTheirThreeSettings()
         Using options As New frmFavoriteCheckerOptions
             options.Show()

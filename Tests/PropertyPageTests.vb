@@ -119,6 +119,11 @@ Public Class PropertyPageTests
         page.chkIE11NotNotifyDownloadComplete.Checked = False
         GetType(frmProperty).GetMethod("LoadVersion11Tab2Settings", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, Nothing)
         Assert.True(page.chkIE11NotNotifyDownloadComplete.Checked)
+        page.chkIE11DisableDeleteBrowsingHistory.Checked = True
+        GetType(frmProperty).GetMethod("SaveBrowserOptions", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {New Control() {page.TabCPIE11Property3}})
+        Assert.True(browser.IE11DisableDeleteBrowsingHistory)
+        Assert.False(browser.IE11RemvoeInternetOptionsTab("Advanced Tab"))
+        browser.IE11DisableDeleteBrowsingHistory = False
         browser.IE11NoBrowserContextMenu = False
         browser.IE11LinksBandEnabled = False
     End Sub

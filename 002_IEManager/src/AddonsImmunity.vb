@@ -7,7 +7,7 @@ Module Module4
         ''' </summary>
         Public Sub GetAddons(ByVal ListViewName As System.Windows.Forms.ListView)
             Dim DtAddons As DataTable = Nothing
-            ' Errors are swallowed, so any rows added before a failure stay in the list.
+            ' An error is shown, and any rows added before it stay in the list.
             Try
                 ' The ListView's Name selects the Addons.xml section: livAddonsImmunityCN reads
                 ' ChineseNormal and livAddonsImmunityFN reads ForeignNormal. Any other name adds
@@ -56,6 +56,7 @@ Module Module4
                 End Select
                 DtAddons.Dispose()
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End Sub
     End Class

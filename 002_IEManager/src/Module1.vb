@@ -21,12 +21,12 @@ Module Module1
         Dim RK As Microsoft.Win32.RegistryKey
         ' An exception outside the per-entry Try blocks ends the whole case here. One example is a
         ' missing top-level key, which leaves objRK as Nothing. For ActiveX, a missing
-        ' Distribution Units key therefore also skips the Ext\Stats pass.
+        ' Distribution Units key only gives no rows of its own.
         Try
             Select Case listViewName.Name
                 Case "livActiveX"
                     objRK = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Code Store Database\Distribution Units")
-                    For Each EachSubKey In objRK.GetSubKeyNames
+                    For Each EachSubKey In If(objRK Is Nothing, New String() {}, objRK.GetSubKeyNames)
                         Try
                             If EachSubKey.StartsWith("{") AndAlso EachSubKey.EndsWith("}") Then
                                 arrStr(0) = EachSubKey
@@ -104,6 +104,7 @@ Module Module1
                                     listViewName.Items.Add(objLVI)
                                     System.Windows.Forms.Application.DoEvents()
                                 End If
+                                RK.Close()
                             End If
                         Catch
                         End Try
@@ -268,6 +269,7 @@ Module Module1
                                     ' InprocServer32 of ClsidExtension. For the second it is the
                                     ' InprocServer32 of BandCLSID.
                                     CLSID = CType(objRK.GetValue("CLSID", ""), String)
+                                    arrStr(5) = ""
                                     If CLSID = "" Then
                                         arrStr(6) = "否（建议删除）"
                                     Else
@@ -325,6 +327,7 @@ Module Module1
                                     arrStr(3) = "SOFTWARE\Microsoft\Internet Explorer\Extensions"
                                     arrStr(4) = EachSubKey
                                     CLSID = CType(objRK.GetValue("CLSID", ""), String)
+                                    arrStr(5) = ""
                                     If CLSID = "" Then
                                         arrStr(6) = "否（建议删除）"
                                     Else
@@ -666,7 +669,7 @@ Module Module1
     ''' </summary>
     Public Sub unRegisterDll(ByVal dllFile As String)
         Try
-            Process.Start("regsvr32.exe", "/u " & dllFile)
+            Process.Start("regsvr32.exe", "/u """ & dllFile & """")
         Catch
         End Try
     End Sub
@@ -740,14 +743,14 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' Recursively copies all values and subkeys. Each value goes through GetValue and SetValue, so
-    ''' it is rewritten with the kind SetValue infers from the returned object.
+    ''' Recursively copies all values and subkeys, each value with its own kind and unexpanded
+    ''' data, then closes both keys.
     ''' </summary>
     Private Sub CopySubKey(ByVal origKey As Microsoft.Win32.RegistryKey, ByVal destKey As Microsoft.Win32.RegistryKey)
         Dim intCounter As Integer
         Dim aryValueNames() As String = origKey.GetValueNames()
         For intCounter = 0 To aryValueNames.Length - 1
-            destKey.SetValue(aryValueNames(intCounter), origKey.GetValue(aryValueNames(intCounter)))
+            destKey.SetValue(aryValueNames(intCounter), origKey.GetValue(aryValueNames(intCounter), Nothing, Microsoft.Win32.RegistryValueOptions.DoNotExpandEnvironmentNames), origKey.GetValueKind(aryValueNames(intCounter)))
             System.Windows.Forms.Application.DoEvents()
         Next
 
@@ -756,6 +759,8 @@ Module Module1
             CopySubKey(origKey.OpenSubKey(arySubKeyNames(intCounter), True), destKey.CreateSubKey(arySubKeyNames(intCounter)))
             System.Windows.Forms.Application.DoEvents()
         Next
+        origKey.Close()
+        destKey.Close()
     End Sub
 
     ''' <summary>

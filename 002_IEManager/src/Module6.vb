@@ -154,7 +154,7 @@ Module Module6
         '把形如 http://主机名/ 的链接转换为主机名
         Private Function URLToHostName(ByVal URl As String) As String
             Dim HostName As String
-            HostName = URl.Remove(0, 7)
+            HostName = URl.Remove(0, URl.IndexOf("//") + 2)
             Dim SlashIndex As Integer = HostName.IndexOf("/")
             If SlashIndex < 0 Then Return HostName
             Return HostName.Substring(0, SlashIndex)
@@ -173,6 +173,7 @@ Module Module6
                     myHttpWebResponse = CType(myHttpWebRequest.GetResponse(), HttpWebResponse)
                     Return myHttpWebResponse.StatusCode.ToString    '返回状态码
                 Catch e As WebException       '返回异常信息
+                    If e.Response IsNot Nothing Then e.Response.Close()
                     Return e.Message
                 Finally
                     ' Closing the response frees its pooled connection for later requests to the

@@ -304,6 +304,7 @@ Module Module_Plugin
                                 If arrSubItems(1) <> "" Then
                                     arrSubItems(3) = "SOFTWARE\Classes\Protocols\Filter"
                                     arrSubItems(4) = strFilter
+                                    arrSubItems(5) = ""
                                     Dim strType As String = ""
                                     Try
                                         strType = objRK.GetValue("CLSID", "")
@@ -337,8 +338,8 @@ Module Module_Plugin
 
                                         ' A path containing "system32" anywhere, in any case, is
                                         ' treated as "usual" without a file check. InStr returns 0
-                                        ' when the text is absent. If slot 5 is Nothing, ToLower
-                                        ' throws and the entry is skipped.
+                                        ' when the text is absent. A CLSID of neither kind leaves
+                                        ' slot 5 empty, so the entry is "unusual".
                                         If InStr(arrSubItems(5).ToLower, "system32") = 0 Then
                                             If File.Exists(System.Environment.ExpandEnvironmentVariables(arrSubItems(5))) = False Then
                                                 arrSubItems(6) = "unusual"
@@ -362,6 +363,7 @@ Module Module_Plugin
                                     Application.DoEvents()
                                 End If
                             End If
+                            objRK.Close()
 
                         Catch exp As Exception
                         End Try
@@ -390,6 +392,7 @@ Module Module_Plugin
                                 If arrSubItems(1) <> "" Then
                                     arrSubItems(3) = "SOFTWARE\Classes\Protocols\Filter"
                                     arrSubItems(4) = strFilter
+                                    arrSubItems(5) = ""
                                     Dim strType As String = ""
                                     Try
                                         strType = objRK.GetValue("CLSID", "")
@@ -439,6 +442,7 @@ Module Module_Plugin
                                     Application.DoEvents()
                                 End If
                             End If
+                            objRK.Close()
 
                         Catch exp As Exception
                         End Try
@@ -671,18 +675,18 @@ Module Module_Plugin
                     listViewName.SelectedItems.Item(0).ImageIndex = 0
                 End If
             ' In this list the status is read from column 1 and the source parent path from column
-            ' 2, and both columns are updated afterwards. An enabled entry is moved under
-            ' Protocols\Filter; any other entry is moved under Protocols\Handler.
+            ' 2, and both are updated afterwards, column 2 to the new parent path. An enabled entry
+            ' is moved under Protocols\Filter; any other entry is moved under Protocols\Handler.
             Case "listViewKnownDlls"
                 If strGUID = "已启用" Then
                     MoveKey(Registry.CurrentUser, strFilct + "\" + strName, Registry.CurrentUser, "Software\Classes\Protocols\Filter\" + strName)
-                    listViewName.SelectedItems.Item(0).SubItems(2).Text = "已禁用"
+                    listViewName.SelectedItems.Item(0).SubItems(2).Text = "Software\Classes\Protocols\Filter"
                     listViewName.SelectedItems.Item(0).SubItems(1).Text = "已禁用"
                     listViewName.SelectedItems.Item(0).ImageIndex = 1
                 Else
                     MoveKey(Registry.CurrentUser, strFilct + "\" + strName, Registry.CurrentUser, "Software\Classes\Protocols\Handler\" + strName)
                     listViewName.SelectedItems.Item(0).ImageIndex = 0
-                    listViewName.SelectedItems.Item(0).SubItems(2).Text = "已启用"
+                    listViewName.SelectedItems.Item(0).SubItems(2).Text = "Software\Classes\Protocols\Handler"
                     listViewName.SelectedItems.Item(0).SubItems(1).Text = "已启用"
                 End If
             Case Else
@@ -780,16 +784,15 @@ Module Module_Plugin
 
 #Region "CopySubKey"
     ''' <summary>
-    ''' Recursively copies all values and then all subkeys, depth first. Value kinds are inferred
-    ''' from the data read: expandable strings are read expanded and written back as plain strings,
-    ''' and integers other than 32-bit are written as strings.
+    ''' Recursively copies all values and then all subkeys, depth first, each value with its own
+    ''' kind and unexpanded data, then closes both keys.
     ''' </summary>
     Private Sub CopySubKey(ByVal origKey As RegistryKey, ByVal destKey As RegistryKey)
         Dim values() As String = origKey.GetValueNames()
         Dim i As Integer
 
         For i = 0 To values.Length - 1
-            destKey.SetValue(values(i), origKey.GetValue(values(i)))
+            destKey.SetValue(values(i), origKey.GetValue(values(i), Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames), origKey.GetValueKind(values(i)))
             Application.DoEvents()
         Next
 
@@ -799,6 +802,8 @@ Module Module_Plugin
             CopySubKey(origKey.OpenSubKey(subKeys(i), True), destKey.CreateSubKey(subKeys(i)))
             Application.DoEvents()
         Next
+        origKey.Close()
+        destKey.Close()
     End Sub
 #End Region
 

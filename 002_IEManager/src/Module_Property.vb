@@ -49,6 +49,7 @@ Module Module_Property
                 key.DeleteValue("FormSuggest Passwords", False)
                 key.DeleteValue("FormSuggest PW Ask", False)
                 key.DeleteValue("FormSuggest Passwords1", False)
+                key.Close()
             End If
         End Sub
 
@@ -332,6 +333,7 @@ Module Module_Property
                     ' exception when the value is already gone.
                     AcceptLiveTile.DeleteValue("", False)
                 End If
+                AcceptLiveTile.Close()
             End Set
         End Property
 #End Region
@@ -370,12 +372,10 @@ Module Module_Property
 
         Public Property IE11DisableDeleteBrowsingHistory() As Boolean
             Get
-                Return OperateRegistry.REG_DWORD_Boolean_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Main", "Advanced Tab", False, False)
+                Return OperateRegistry.REG_DWORD_Boolean_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Main", "DisableDeleteBrowsingHistory_IEManager", False, False)
             End Get
             Set(ByVal value As Boolean)
-                ' This writes the same "Advanced Tab" value that
-                ' IE11RemvoeInternetOptionsTab("Advanced Tab") controls, so the two always agree.
-                OperateRegistry.REG_DWORD_Boolean_SetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Main", "Advanced Tab", value, True, False)
+                OperateRegistry.REG_DWORD_Boolean_SetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Main", "DisableDeleteBrowsingHistory_IEManager", value, True, False)
                 ' Runs after the flag write in both directions and clears the stored FormSuggest
                 ' password values, as the comment above the constructor explains.
                 FixNotSaveFormPassword()

@@ -98,11 +98,11 @@ Public Class frmDeleting
 
         If rbDelRegAndFile.Checked Then
             If Me.keyName2_1 <> "" Then
-                ' Delete failures are swallowed so the dialog still closes.
+                ' A delete failure is shown, and the dialog still closes.
                 Try
                     GlobalClass.DeleteDLLFile(Me.keyName2_1)
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End If
         End If

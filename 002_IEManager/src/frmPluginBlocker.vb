@@ -44,7 +44,8 @@ Public Class frmPluginBlocker
                 For Each iitm As ListViewItem In Me.PluginList.Items
                     Try
                         ' SubItems(1) is the CLSID column, so the blocked state is stored per
-                        ' CLSID. If this throws, that item keeps its old status text and Tag.
+                        ' CLSID. If this throws, the error is shown and that item keeps its old
+                        ' status text and Tag.
                         DisableActiveX(iitm.SubItems(1).Text) = iitm.Checked
                         If iitm.Checked Then
                             iitm.SubItems(2).Text = "Blocked"
@@ -58,6 +59,7 @@ Public Class frmPluginBlocker
                             iitm.ForeColor = Color.Black
                         End If
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 Next
             End If

@@ -164,15 +164,15 @@ Public Class frmRepair
             ' OpenSubKey returns Nothing for an unregistered extension, so GetValue throws and the
             ' catch reports failure. The empty default turns a missing default value into "".
             Dim subStr As String = CType(Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(fileType).GetValue("", ""), String)
-            ' If the extension has no default value, nothing is written and the function still
-            ' returns True.
+            ' If the extension has no default value, nothing is written and the function returns
+            ' False.
             If Not subStr = "" Then
                 ' The flag goes on the key named by the extension's default value, not on the
                 ' extension key itself. CreateSubKey needs write access to HKCR, and a denial
                 ' lands in the catch.
                 Microsoft.Win32.Registry.ClassesRoot.CreateSubKey(subStr).SetValue("EditFlags", 0)
             End If
-            Return True
+            Return subStr <> ""
         Catch ex As Exception
             Return False
         End Try
