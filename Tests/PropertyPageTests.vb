@@ -108,19 +108,20 @@ Public Class PropertyPageTests
     Public Sub VersionGroupLoadersReadTheBrowserOptions()
         Dim browser As New MyClsIE With {.IE11NoBrowserContextMenu = True, .IE11LinksBandEnabled = True}
         Dim page As frmProperty = OpenPage()
+        Dim run = Sub(name As String, args As Object()) GetType(frmProperty).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, args)
         For Each loader As String In {"LoadToolsSettings", "LoadLogSettings", "LoadNetworkSettings", "LoadVersion10Tab1Settings", "LoadVersion10Tab2Settings",
                                       "LoadVersion10Tab3Settings", "LoadVersion11Tab1Settings", "LoadVersion11Tab2Settings", "LoadVersion11Tab3Settings"}
-            GetType(frmProperty).GetMethod(loader, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, Nothing)
+            run(loader, Nothing)
         Next
         Assert.True(page.chkIE9NoBrowserContextMenu.Checked And page.chkIE10LinksBandEnabled.Checked And page.chkIE11NoBrowserContextMenu.Checked)
         Assert.False(page.chkIE11DisableChangeHP.Checked)
         page.chkIE11NotNotifyDownloadComplete.Checked = True
-        GetType(frmProperty).GetMethod("SaveBrowserOptions", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {New Control() {page.TabCPIE11Property2}})
+        run("SaveBrowserOptions", {New Control() {page.TabCPIE11Property2}})
         page.chkIE11NotNotifyDownloadComplete.Checked = False
-        GetType(frmProperty).GetMethod("LoadVersion11Tab2Settings", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, Nothing)
+        run("LoadVersion11Tab2Settings", Nothing)
         Assert.True(page.chkIE11NotNotifyDownloadComplete.Checked)
         page.chkIE11DisableDeleteBrowsingHistory.Checked = True
-        GetType(frmProperty).GetMethod("SaveBrowserOptions", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {New Control() {page.TabCPIE11Property3}})
+        run("SaveBrowserOptions", {New Control() {page.TabCPIE11Property3}})
         Assert.True(browser.IE11DisableDeleteBrowsingHistory)
         Assert.False(browser.IE11RemvoeInternetOptionsTab("Advanced Tab"))
         browser.IE11DisableDeleteBrowsingHistory = False
