@@ -4,8 +4,8 @@ Imports System.Reflection
 Imports IEManager
 
 ''' <summary>
-''' The favorites page (issue 7) on a made favorites folder, its links served by the test's own
-''' HTTP listener on 127.0.0.1.
+''' The favorites page on a made favorites folder, its links served by the test's own HTTP
+''' listener on 127.0.0.1.
 ''' </summary>
 Public Class FavoritesTests
     Implements IDisposable

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports IEManager
 
 ''' <summary>
-''' The hosts page (issue 6): its list read from and saved to a hosts file of the test's own.
+''' The hosts page: its list read from and saved to a hosts file of the test's own.
 ''' </summary>
 Public Class HostsTests
     Implements IDisposable
