@@ -1,5 +1,5 @@
 Imports Microsoft.Win32
-Module Module4
+Module Module_AddonsImmunity
     Public Class AddonsImmunity
 
         ''' <summary>

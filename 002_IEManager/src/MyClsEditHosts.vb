@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Text.RegularExpressions
 Imports System.Text
 Imports System.Net
-Module Module5
+Module Module_Hosts
     Public Class MyClsEditHosts
 
         ''' <summary>

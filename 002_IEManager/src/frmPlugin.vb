@@ -1,6 +1,6 @@
 ''' <summary>
-''' The add-on page: the seven lists that Module1 fills, the details of the selected add-on, and the
-''' buttons that enable, disable and delete it.
+''' The add-on page: the seven lists that Module_Addons fills, the details of the selected add-on,
+''' and the buttons that enable, disable and delete it.
 ''' </summary>
 Public Class frmPlugin
 

@@ -3,7 +3,7 @@ Imports IEManager.Resources
 Imports W7MPCL.ShowHelpTip
 Imports PCL.clsListViewItemSorter
 Public Class frmPluginBlocker
-    Dim di As Module4.AddonsImmunity = New Module4.AddonsImmunity
+    Dim di As Module_AddonsImmunity.AddonsImmunity = New Module_AddonsImmunity.AddonsImmunity
 
     Private Sub frmPluginBlocker_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         W7MPCL.DPI.SetListViewColumnWidth(Me.PluginList)

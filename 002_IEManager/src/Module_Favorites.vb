@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Net
 Imports System.Threading
 Imports System.Net.Sockets
-Module Module6
+Module Module_Favorites
 
     ''' <summary>
     ''' Requests get a timeout only when this is True and intTimeout is nonzero. Otherwise the

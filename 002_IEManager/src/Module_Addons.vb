@@ -1,4 +1,4 @@
-Module Module1
+Module Module_Addons
 
     Public blnCLSID As Boolean = False
     Public trueDel As Boolean
