@@ -46,7 +46,7 @@ Public Class HostsTests
 
     <Fact>
     Public Sub EditDialogOkRejectsAnInvalidIpAddsAndChangesRows()
-        frmEditHosts.objFrmMain = page
+        frmEditHosts.objFrmHosts = page
         Using dialog As New frmEditHosts("", "", True)
             dialog.Show()
             dialog.txtIP.Text = "256.0.0.1"

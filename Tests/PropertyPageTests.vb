@@ -39,7 +39,7 @@ Public Class PropertyPageTests
     <Fact>
     Public Sub SaveKeepsChangesAndRecoverClearsThem()
         Dim page As frmProperty = OpenPage()
-        page.NameTextBox.Text = "folder"
+        page.FolderTextBox.Text = "folder"
         page.VerboseCheckBox.Checked = True
         page.AutoUpdateCheckBox.Checked = True
         page.IntervalNumeric.Value = 90
@@ -49,14 +49,14 @@ Public Class PropertyPageTests
         page.btnXSaveProperty.PerformClick()
 
         page = OpenPage()
-        Assert.Equal("folder", page.NameTextBox.Text)
+        Assert.Equal("folder", page.FolderTextBox.Text)
         Assert.True(page.VerboseCheckBox.Checked And page.FilterCheckBox.Checked And page.ShowSystemCheckBox.Checked)
         Assert.False(page.OptionCheck16.Checked)
         Assert.Equal(90D, page.IntervalNumeric.Value)
 
         page.btnXRecoverProperty.PerformClick()
         page = OpenPage()
-        Assert.Equal("", page.NameTextBox.Text)
+        Assert.Equal("", page.FolderTextBox.Text)
         Assert.False(page.VerboseCheckBox.Checked Or page.FilterCheckBox.Checked Or page.ShowSystemCheckBox.Checked Or page.OptionCheck16.Checked)
         Assert.True(New PreferenceStore().Option16Disabled)
     End Sub
@@ -72,17 +72,17 @@ Public Class PropertyPageTests
         Assert.Equal({"a", "b", "c"}, items.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
 
         items.Items(2).Selected = True
-        Assert.True(page.EditButton.Enabled And Not page.AddButton.Enabled)
-        page.EditButton.PerformClick()
+        Assert.True(page.MoveUpButton.Enabled And Not page.MoveDownButton.Enabled)
+        page.MoveUpButton.PerformClick()
         Assert.Equal({"a", "c", "b"}, items.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
         items.SelectedItems.Clear()
         items.Items(0).Selected = True
-        page.AddButton.PerformClick()
+        page.MoveDownButton.PerformClick()
         page.NewItemButton.PerformClick()
         items.Items(3).Text = "d"
         items.SelectedItems.Clear()
         items.Items(2).Selected = True
-        page.ApplyButton.PerformClick()
+        page.DeleteItemButton.PerformClick()
         Assert.Equal({"c", "a", "d"}, items.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
         Assert.True(items.Items(2).Selected)
         page.btnXSaveProperty.PerformClick()

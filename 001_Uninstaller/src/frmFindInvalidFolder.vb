@@ -31,15 +31,15 @@ Public Class frmFindInvalidFolder
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------
     Private Sub btnSelectAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectAll.Click
-        For Each eff As ListViewItem In livInvalidProgramFilesDir.Items
-            eff.Checked = True
+        For Each item As ListViewItem In livInvalidProgramFilesDir.Items
+            item.Checked = True
         Next
         proListView(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------
     Private Sub btnDeselectAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeselectAll.Click
-        For Each eff As ListViewItem In livInvalidProgramFilesDir.Items
-            eff.Checked = False
+        For Each item As ListViewItem In livInvalidProgramFilesDir.Items
+            item.Checked = False
         Next
         proListView(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
     End Sub
@@ -53,16 +53,16 @@ Public Class frmFindInvalidFolder
         pgr.ProgressAnimation = ProgressDialog.StandardProgressAnimations.Recycle
         pgr.Show(0, "Delete Files", My.Application.Info.ProductName & " Removing to RecycleBin")
         Application.DoEvents()
-        For Each eff As ListViewItem In checkedItems
+        For Each item As ListViewItem In checkedItems
             ' A True result means the user cancelled, so the remaining checked folders stay both
             ' on disk and in the list.
-            If pgr.UpdateProgress(i, checkedItems.Count, "Removing " & eff.Text) Then
+            If pgr.UpdateProgress(i, checkedItems.Count, "Removing " & item.Text) Then
                 pgr.Dispose() : Enabled = True : Return
             End If
             Try
                 ' A folder that could not be recycled keeps its row.
-                ShellDelToRecycled(eff.Text, False)
-                eff.Remove()
+                ShellDelToRecycled(item.Text, False)
+                item.Remove()
             Catch : End Try
             i += 1
             ' Keeps the progress dialog painting and its cancel button responsive during the loop.

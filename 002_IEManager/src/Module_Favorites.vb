@@ -10,7 +10,7 @@ Module Module_Favorites
     ''' </summary>
     Public blnTimeout As Boolean                        '是否判断超时
     ''' <summary>
-    ''' CheckFavorites.c converts this with CShort, so values above 32767 overflow.
+    ''' CheckFavorites.Check converts this with CShort, so values above 32767 overflow.
     ''' </summary>
     Public intTimeout As Integer = 5000                 '超时的时间，单位毫秒
     Public byteThreadNum As Byte = 5                    '默认使用5个线程
@@ -127,7 +127,7 @@ Module Module_Favorites
         ''' Checks one link and reports to the parent form. Only failures other than a non-http link
         ''' pass True as the third argument.
         ''' </summary>
-        Public Sub c()
+        Public Sub Check()
             Dim StrResult As String = IsWebAccessible(strURL, CShort(intTimeout))
             ' Only status OK counts as success. Another success code such as "Created" is reported
             ' like an error.

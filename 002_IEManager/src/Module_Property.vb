@@ -14,8 +14,8 @@ Module Module_Property
     ''' created and all of them see the same registry settings.
     ''' </summary>
     Public Class MyClsIE
-        Private str1 As String = "Stop clearing saved form Password"
-        Private str3 As String = "Stop clearing history"
+        Private strStopClearingPassword As String = "Stop clearing saved form Password"
+        Private strStopClearingHistory As String = "Stop clearing history"
 
         ' If active IE window save passwords , it will save form passward in registry again
         Sub New()
@@ -25,11 +25,12 @@ Module Module_Property
         End Sub
 
         Private Sub MultiLanguage()
-            ' Under Traditional Chinese the lookup is skipped and str1 and str3 keep their initial
-            ' values. Every other language takes texts 2600 and 2601.
+            ' Under Traditional Chinese the lookup is skipped and strStopClearingPassword and
+            ' strStopClearingHistory keep their initial values. Every other language takes texts 2600
+            ' and 2601.
             If W10MPCL.MultiLanguage.CurrentLanguage <> W10MPCL.MultiLanguage.LanguageType.Traditional_Chinese.ToString Then
-                W10MPCL.MultiLanguage.StringUpdateLangText(str1, 2600)
-                W10MPCL.MultiLanguage.StringUpdateLangText(str3, 2601)
+                W10MPCL.MultiLanguage.StringUpdateLangText(strStopClearingPassword, 2600)
+                W10MPCL.MultiLanguage.StringUpdateLangText(strStopClearingHistory, 2601)
             End If
         End Sub
 
@@ -127,12 +128,12 @@ Module Module_Property
         Public Property IE11DisableAutoSuggest() As Boolean 'Not Allow sites to perform Internet search queries when typing in the Address bar
             Get
                 'HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\SearchScopes\{1DD21CC5-8D5A-40dc-B73E-418A6459C0F6}
-                Dim key As String = OperateRegistry.REG_SZ_GetValue(CurrentUser,
+                Dim marker As String = OperateRegistry.REG_SZ_GetValue(CurrentUser,
                                                                   "Software\Microsoft\Internet Explorer\SearchScopes\{1DD21CC5-8D5A-40dc-B73E-418A6459C0F6}",
                                                                   "", "")
                 ' The scope key's unnamed default value acts as the switch. Only the exact marker
                 ' "_IEManager" means on. A missing value reads as "" and so counts as off.
-                If key = "_IEManager" Then
+                If marker = "_IEManager" Then
                     Return True
                 Else
                     Return False
@@ -154,12 +155,12 @@ Module Module_Property
         Public Property IE11AutoCompleteGroups() As Boolean
             Get
                 'At Windows 8.1 Change DWORD value Name "OwnerFlags" to Hexadecimal base="-1" will cause Error.
-                Dim key As Int32 = OperateRegistry.REG_DWORD_GetValue(CurrentUser,
+                Dim ownerFlags As Int32 = OperateRegistry.REG_DWORD_GetValue(CurrentUser,
                                                                   "Software\Microsoft\Internet Explorer\BaggageSearchScope",
                                                                   "OwnerFlags", -2)
                 ' Only OwnerFlags = 0 counts as on. A missing value reads as -2, and any other
                 ' number, including the 5 written below, counts as off.
-                If key = 0 Then
+                If ownerFlags = 0 Then
                     Return True
                 Else
                     Return False
@@ -206,8 +207,8 @@ Module Module_Property
         Public Property IE11DisableNotifyDownloadComplete() As Boolean
             Get
                 'HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Download
-                Dim key As String = OperateRegistry.REG_SZ_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Download", "DisableNotifyDownloadComplete_IEManager", "")
-                If key = "_IEManager" Then
+                Dim marker As String = OperateRegistry.REG_SZ_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Download", "DisableNotifyDownloadComplete_IEManager", "")
+                If marker = "_IEManager" Then
                     Return True
                 Else
                     Return False
@@ -228,8 +229,8 @@ Module Module_Property
         Public Property IE11DisableCheckExeSignatures() As Boolean
             Get
                 'HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Download
-                Dim key As String = OperateRegistry.REG_SZ_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Download", "CheckExeSignatures_IEManager", "")
-                If key = "_IEManager" Then
+                Dim marker As String = OperateRegistry.REG_SZ_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\Download", "CheckExeSignatures_IEManager", "")
+                If marker = "_IEManager" Then
                     Return True
                 Else
                     Return False

@@ -6,8 +6,8 @@ Public Class frmDeleting
 
     Private SubKeyName As String
     Private EndSubKeyName As String
-    Private keyName2 As String
-    Private keyName2_1 As String
+    Private CLSName As String
+    Private FileName As String
 
     Public Sub New(ByVal listViewName As ListView, ByVal SubKeyName As String, ByVal EndSubKeyName As String, ByVal CLSName As String, ByVal FileName As String)
 
@@ -18,9 +18,8 @@ Public Class frmDeleting
         listView1 = listViewName
         Me.SubKeyName = SubKeyName
         Me.EndSubKeyName = EndSubKeyName
-        ' CLSName is kept as keyName2 and FileName as keyName2_1.
-        Me.keyName2 = CLSName
-        Me.keyName2_1 = FileName
+        Me.CLSName = CLSName
+        Me.FileName = FileName
     End Sub
 
     Private Sub frmDeleting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -48,21 +47,21 @@ Public Class frmDeleting
                 'Deletes all the entries under the HKEY_LOCAL_MACHINE
                 GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName + "\" + EndSubKeyName, "")
                 'Deletes all the CLSID entries under the HKEY_LOCAL_MACHINE
-                GlobalClass.DeleteSubKeys(Registry.LocalMachine, "SOFTWARE\Classes\CLSID\" + keyName2, "")
+                GlobalClass.DeleteSubKeys(Registry.LocalMachine, "SOFTWARE\Classes\CLSID\" + CLSName, "")
                 'Deletes all the entries under the HKEY_CLASSES_ROOT
-                GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + keyName2, "")
+                GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + CLSName, "")
             Case "livBHOs"
                 'Deletes all the entries under the HKEY_LOCAL_MACHINE
                 GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName + "\" + EndSubKeyName, "")
                 'Deletes all the entries under the HKEY_CLASSES_ROOT
-                GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + keyName2, "")
+                GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + CLSName, "")
             ' Here EndSubKeyName is passed as the separate third argument instead of being joined
             ' onto the path.
             Case "livToolbars"
                 'Delete Key
                 GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName, EndSubKeyName)
                 'Delete KeyName2 of HKEY_CLASSES_ROOT
-                GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + keyName2, "")
+                GlobalClass.DeleteSubKeys(Registry.ClassesRoot, "CLSID\" + CLSName, "")
             Case "livBands"
                 'Deletes all the entries under the HKEY_CLASSES_ROOT
                 GlobalClass.DeleteSubKeys(Registry.ClassesRoot, SubKeyName + "\" + EndSubKeyName, "")
@@ -72,9 +71,8 @@ Public Class frmDeleting
             Case "livMenus"
                 GlobalClass.DeleteSubKeys(Registry.LocalMachine, SubKeyName + "\" + EndSubKeyName, "")
             Case "livContextMenu"
-                ' This list joins keyName2 (the CLSName argument) onto the path, not
-                ' EndSubKeyName.
-                GlobalClass.DeleteSubKeys(Registry.CurrentUser, SubKeyName + "\" + keyName2, "")
+                ' This list joins CLSName onto the path, not EndSubKeyName.
+                GlobalClass.DeleteSubKeys(Registry.CurrentUser, SubKeyName + "\" + CLSName, "")
         End Select
 
         DeleteFile()
@@ -85,22 +83,22 @@ Public Class frmDeleting
     End Sub
 
     ''' <summary>
-    ''' An empty keyName2_1 means no file action. The checkbox and the radio button are checked
+    ''' An empty FileName means no file action. The checkbox and the radio button are checked
     ''' separately, so with both selected the rename runs before the delete.
     ''' </summary>
     Private Sub DeleteFile()
         If chkUnDll.Checked Then
-            If Me.keyName2_1 <> "" Then
-                GlobalClass.ReNameDLLFile(Me.keyName2_1)
+            If Me.FileName <> "" Then
+                GlobalClass.ReNameDLLFile(Me.FileName)
             End If
         End If
         Application.DoEvents()
 
         If rbDelRegAndFile.Checked Then
-            If Me.keyName2_1 <> "" Then
+            If Me.FileName <> "" Then
                 ' A delete failure is shown, and the dialog still closes.
                 Try
-                    GlobalClass.DeleteDLLFile(Me.keyName2_1)
+                    GlobalClass.DeleteDLLFile(Me.FileName)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try

@@ -3,7 +3,7 @@ Imports System.Security.Permissions
 
 Partial Public Class frmEditHosts
 
-    Public Shared objFrmMain As frmHosts
+    Public Shared objFrmHosts As frmHosts
     Private IP As String
     Private Host As String
     Private blnNew As Boolean
@@ -37,16 +37,16 @@ Partial Public Class frmEditHosts
             Exit Sub
         End If
         If Not blnNew Then
-            ' Edit mode overwrites the first selected row of the main list, so objFrmMain must be
+            ' Edit mode overwrites the first selected row of the main list, so objFrmHosts must be
             ' set and have a row selected; otherwise Item(0) throws.
-            objFrmMain.livHosts.SelectedItems.Item(0).Text = txtIP.Text
-            objFrmMain.livHosts.SelectedItems.Item(0).SubItems.Item(1).Text = txtHost.Text
+            objFrmHosts.livHosts.SelectedItems.Item(0).Text = txtIP.Text
+            objFrmHosts.livHosts.SelectedItems.Item(0).SubItems.Item(1).Text = txtHost.Text
         Else
             Dim lviAdd As New ListViewItem(New String() {txtIP.Text, txtHost.Text})
 
-            objFrmMain.livHosts.Items.Add(lviAdd)
+            objFrmHosts.livHosts.Items.Add(lviAdd)
             ' Add appends, so the new row is the last one.
-            objFrmMain.livHosts.EnsureVisible(objFrmMain.livHosts.Items.Count - 1)
+            objFrmHosts.livHosts.EnsureVisible(objFrmHosts.livHosts.Items.Count - 1)
         End If
         Me.Close()
     End Sub

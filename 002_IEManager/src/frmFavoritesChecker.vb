@@ -51,7 +51,7 @@ Public Class frmFavoritesChecker
         Dim job As KeyValuePair(Of Integer, CheckFavorites) = Nothing
         While jobs.TryDequeue(job)
             Try
-                job.Value.c()
+                job.Value.Check()
             Catch ex As Exception
                 If Not IsDisposed Then WriteListView(CShort(job.Key), "", True, ex.Message)
             End Try

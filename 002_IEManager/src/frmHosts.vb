@@ -6,7 +6,7 @@ Public Class frmHosts
     Friend Hosts As New MyClsEditHosts
 
     Private Sub frmHosts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        frmEditHosts.objFrmMain = Me
+        frmEditHosts.objFrmHosts = Me
         Try
             Hosts.ReadHostsFile(livHosts)
         Catch ex As Exception

@@ -3,17 +3,16 @@ Imports IEManager.Resources
 Imports W7MPCL.ShowHelpTip
 Imports PCL.clsListViewItemSorter
 Public Class frmPluginBlocker
-    Dim di As Module_AddonsImmunity.AddonsImmunity = New Module_AddonsImmunity.AddonsImmunity
+    Dim addons As Module_AddonsImmunity.AddonsImmunity = New Module_AddonsImmunity.AddonsImmunity
 
     Private Sub frmPluginBlocker_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         W7MPCL.DPI.SetListViewColumnWidth(Me.PluginList)
-        di.GetAddons(Me.PluginList)
+        addons.GetAddons(Me.PluginList)
         ' Runs after the list is filled because the count reads each item's Tag, and sets the
         ' label at load rather than only on a tab change.
         TabControl1_SelectedTabChanged(CategoryTabs.SelectedTab)
-        Dim blallt As String = "Double-click on any profile in the list above to edit the values for that profile."
         HelpBalloon.SetBalloonCaption(HelpPicture, "Tips:")
-        HelpBalloon.SetBalloonText(HelpPicture, blallt)
+        HelpBalloon.SetBalloonText(HelpPicture, "Double-click on any profile in the list above to edit the values for that profile.")
         AddHandler HelpBalloon.BalloonDisplaying, AddressOf BalloonTip_BalloonDisplaying
         Me.Cursor = Cursors.Default
     End Sub

@@ -67,11 +67,11 @@ Partial Public Class frmProperty
     Friend WithEvents StartupGroup As System.Windows.Forms.GroupBox
     Friend WithEvents ConfirmCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents BrowseButton As System.Windows.Forms.Button
-    Friend WithEvents ResetButton As System.Windows.Forms.Button
-    Friend WithEvents ApplyButton As System.Windows.Forms.Button
+    Friend WithEvents EditItemButton As System.Windows.Forms.Button
+    Friend WithEvents DeleteItemButton As System.Windows.Forms.Button
     Friend WithEvents DeleteButton As System.Windows.Forms.Button
-    Friend WithEvents AddButton As System.Windows.Forms.Button
-    Friend WithEvents EditButton As System.Windows.Forms.Button
+    Friend WithEvents MoveDownButton As System.Windows.Forms.Button
+    Friend WithEvents MoveUpButton As System.Windows.Forms.Button
     Friend WithEvents NewItemButton As System.Windows.Forms.Button
     Friend WithEvents ClearItemsButton As System.Windows.Forms.Button
     Friend WithEvents ItemsListView As System.Windows.Forms.ListView
@@ -83,7 +83,7 @@ Partial Public Class frmProperty
     Friend WithEvents TitleLabel As System.Windows.Forms.Label
     Friend WithEvents PathTextBox As System.Windows.Forms.TextBox
     Friend WithEvents PathLabel As System.Windows.Forms.Label
-    Friend WithEvents NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FolderTextBox As System.Windows.Forms.TextBox
     Friend WithEvents OptionsGroup As System.Windows.Forms.GroupBox
     Friend WithEvents LoggingCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents VerboseCheckBox As System.Windows.Forms.CheckBox

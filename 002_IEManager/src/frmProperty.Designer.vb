@@ -83,15 +83,15 @@ Partial Public Class frmProperty
         Me.AutoStartCheckBox = New System.Windows.Forms.CheckBox()
         Me.ShowTipsCheckBox = New System.Windows.Forms.CheckBox()
         Me.PathTextBox = New System.Windows.Forms.TextBox()
-        Me.NameTextBox = New System.Windows.Forms.TextBox()
+        Me.FolderTextBox = New System.Windows.Forms.TextBox()
         Me.BrowseButton = New System.Windows.Forms.Button()
         Me.ItemsListView = New System.Windows.Forms.ListView()
         Me.NameColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.NewItemButton = New System.Windows.Forms.Button()
-        Me.ResetButton = New System.Windows.Forms.Button()
-        Me.ApplyButton = New System.Windows.Forms.Button()
-        Me.EditButton = New System.Windows.Forms.Button()
-        Me.AddButton = New System.Windows.Forms.Button()
+        Me.EditItemButton = New System.Windows.Forms.Button()
+        Me.DeleteItemButton = New System.Windows.Forms.Button()
+        Me.MoveUpButton = New System.Windows.Forms.Button()
+        Me.MoveDownButton = New System.Windows.Forms.Button()
         Me.ClearItemsButton = New System.Windows.Forms.Button()
         Me.HelpLink = New System.Windows.Forms.LinkLabel()
         Me.ResetLinkLabel = New System.Windows.Forms.LinkLabel()
@@ -355,11 +355,11 @@ Partial Public Class frmProperty
         Me.PathTextBox.Name = "PathTextBox"
         Me.PathTextBox.Size = New System.Drawing.Size(300, 24)
         '
-        'NameTextBox
+        'FolderTextBox
         '
-        Me.NameTextBox.Location = New System.Drawing.Point(10, 359)
-        Me.NameTextBox.Name = "NameTextBox"
-        Me.NameTextBox.Size = New System.Drawing.Size(214, 24)
+        Me.FolderTextBox.Location = New System.Drawing.Point(10, 359)
+        Me.FolderTextBox.Name = "FolderTextBox"
+        Me.FolderTextBox.Size = New System.Drawing.Size(214, 24)
         '
         'BrowseButton
         '
@@ -392,37 +392,37 @@ Partial Public Class frmProperty
         Me.NewItemButton.Size = New System.Drawing.Size(80, 25)
         Me.NewItemButton.Text = "Add"
         '
-        'ResetButton
+        'EditItemButton
         '
-        Me.ResetButton.Enabled = False
-        Me.ResetButton.Location = New System.Drawing.Point(570, 40)
-        Me.ResetButton.Name = "ResetButton"
-        Me.ResetButton.Size = New System.Drawing.Size(80, 25)
-        Me.ResetButton.Text = "Edit"
+        Me.EditItemButton.Enabled = False
+        Me.EditItemButton.Location = New System.Drawing.Point(570, 40)
+        Me.EditItemButton.Name = "EditItemButton"
+        Me.EditItemButton.Size = New System.Drawing.Size(80, 25)
+        Me.EditItemButton.Text = "Edit"
         '
-        'ApplyButton
+        'DeleteItemButton
         '
-        Me.ApplyButton.Enabled = False
-        Me.ApplyButton.Location = New System.Drawing.Point(570, 70)
-        Me.ApplyButton.Name = "ApplyButton"
-        Me.ApplyButton.Size = New System.Drawing.Size(80, 25)
-        Me.ApplyButton.Text = "Delete"
+        Me.DeleteItemButton.Enabled = False
+        Me.DeleteItemButton.Location = New System.Drawing.Point(570, 70)
+        Me.DeleteItemButton.Name = "DeleteItemButton"
+        Me.DeleteItemButton.Size = New System.Drawing.Size(80, 25)
+        Me.DeleteItemButton.Text = "Delete"
         '
-        'EditButton
+        'MoveUpButton
         '
-        Me.EditButton.Enabled = False
-        Me.EditButton.Location = New System.Drawing.Point(570, 100)
-        Me.EditButton.Name = "EditButton"
-        Me.EditButton.Size = New System.Drawing.Size(80, 25)
-        Me.EditButton.Text = "Up"
+        Me.MoveUpButton.Enabled = False
+        Me.MoveUpButton.Location = New System.Drawing.Point(570, 100)
+        Me.MoveUpButton.Name = "MoveUpButton"
+        Me.MoveUpButton.Size = New System.Drawing.Size(80, 25)
+        Me.MoveUpButton.Text = "Up"
         '
-        'AddButton
+        'MoveDownButton
         '
-        Me.AddButton.Enabled = False
-        Me.AddButton.Location = New System.Drawing.Point(570, 130)
-        Me.AddButton.Name = "AddButton"
-        Me.AddButton.Size = New System.Drawing.Size(80, 25)
-        Me.AddButton.Text = "Down"
+        Me.MoveDownButton.Enabled = False
+        Me.MoveDownButton.Location = New System.Drawing.Point(570, 130)
+        Me.MoveDownButton.Name = "MoveDownButton"
+        Me.MoveDownButton.Size = New System.Drawing.Size(80, 25)
+        Me.MoveDownButton.Text = "Down"
         '
         'ClearItemsButton
         '
@@ -1034,14 +1034,14 @@ Partial Public Class frmProperty
         Me.GeneralTabPanel.Controls.Add(Me.AutoStartCheckBox)
         Me.GeneralTabPanel.Controls.Add(Me.ShowTipsCheckBox)
         Me.GeneralTabPanel.Controls.Add(Me.PathTextBox)
-        Me.GeneralTabPanel.Controls.Add(Me.NameTextBox)
+        Me.GeneralTabPanel.Controls.Add(Me.FolderTextBox)
         Me.GeneralTabPanel.Controls.Add(Me.BrowseButton)
         Me.GeneralTabPanel.Controls.Add(Me.ItemsListView)
         Me.GeneralTabPanel.Controls.Add(Me.NewItemButton)
-        Me.GeneralTabPanel.Controls.Add(Me.ResetButton)
-        Me.GeneralTabPanel.Controls.Add(Me.ApplyButton)
-        Me.GeneralTabPanel.Controls.Add(Me.EditButton)
-        Me.GeneralTabPanel.Controls.Add(Me.AddButton)
+        Me.GeneralTabPanel.Controls.Add(Me.EditItemButton)
+        Me.GeneralTabPanel.Controls.Add(Me.DeleteItemButton)
+        Me.GeneralTabPanel.Controls.Add(Me.MoveUpButton)
+        Me.GeneralTabPanel.Controls.Add(Me.MoveDownButton)
         Me.GeneralTabPanel.Controls.Add(Me.ClearItemsButton)
         Me.GeneralTabPanel.Controls.Add(Me.HelpLink)
         Me.GeneralTabPanel.Controls.Add(Me.ResetLinkLabel)

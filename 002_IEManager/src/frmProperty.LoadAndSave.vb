@@ -20,22 +20,21 @@ Partial Public Class frmProperty
         AddHandler ContextBalloonTip.BalloonDisplaying, AddressOf ShowHelpTip.BalloonTip_BalloonDisplaying
 
         ' StartsWith means the first matching prefix wins, so the order of these checks matters if
-        ' one prefix begins another. If none matches, _downloadPath keeps its previous value, and
-        ' CDbl below needs that value to be numeric.
+        ' one prefix begins another. If none matches, _ieVersion stays 0.
         If _settingsStore.OSVersion.StartsWith(StringTable.GetString(52239)) Then
-            _downloadPath = CStr(8)
+            _ieVersion = 8
         ElseIf _settingsStore.OSVersion.StartsWith(StringTable.GetString(52246)) Then
-            _downloadPath = CStr(9)
+            _ieVersion = 9
         ElseIf _settingsStore.OSVersion.StartsWith(StringTable.GetString(52253)) Then
-            _downloadPath = CStr(10)
+            _ieVersion = 10
         ElseIf _settingsStore.OSVersion.StartsWith(StringTable.GetString(52262)) Then
-            _downloadPath = CStr(11)
+            _ieVersion = 11
         End If
 
         ' Each branch hides the tabs of every other group and loads only its own group's settings.
         ' If no branch matches, every tab stays visible and no settings are loaded into any of
         ' them.
-        If CDbl(_downloadPath) = 8 Then
+        If _ieVersion = 8 Then
             ToolsTab.Visible = False
             LogTab.Visible = False
             NetworkTab.Visible = False
@@ -48,7 +47,7 @@ Partial Public Class frmProperty
             Call LoadSettingsToControls()
             Call LoadOptionCheckboxes()
             Call LoadFeatureCheckboxes()
-        ElseIf CDbl(_downloadPath) = 9 Then
+        ElseIf _ieVersion = 9 Then
             GeneralTab.Visible = False
             AdvancedTab.Visible = False
             DisplayTab.Visible = False
@@ -61,7 +60,7 @@ Partial Public Class frmProperty
             Call LoadToolsSettings()
             Call LoadLogSettings()
             Call LoadNetworkSettings()
-        ElseIf CDbl(_downloadPath) = 10 Then
+        ElseIf _ieVersion = 10 Then
             GeneralTab.Visible = False
             AdvancedTab.Visible = False
             DisplayTab.Visible = False
@@ -74,7 +73,7 @@ Partial Public Class frmProperty
             Call LoadVersion10Tab1Settings()
             Call LoadVersion10Tab2Settings()
             Call LoadVersion10Tab3Settings()
-        ElseIf CDbl(_downloadPath) = 11 Then
+        ElseIf _ieVersion = 11 Then
             GeneralTab.Visible = False
             AdvancedTab.Visible = False
             DisplayTab.Visible = False
@@ -94,7 +93,7 @@ Partial Public Class frmProperty
     Private Sub LoadSettingsToControls()
         With _settingsStore
             PathTextBox.Text = .WorkingPath
-            NameTextBox.Text = .FolderPath
+            FolderTextBox.Text = .FolderPath
             .LoadItems(ItemsListView)
             ConfirmCheckBox.Checked = .Confirm
             EnableCheckBox.Checked = .Enabled
@@ -115,16 +114,16 @@ Partial Public Class frmProperty
     Private Sub OnBrowseFolderClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseButton.Click
         FolderDialog.ShowNewFolderButton = True
         FolderDialog.Description = StringTable.GetString(52271)
-        ' On Cancel, NameTextBox, which maps to FolderPath, keeps its current text.
+        ' On Cancel, FolderTextBox, which maps to FolderPath, keeps its current text.
         If FolderDialog.ShowDialog() = DialogResult.OK Then
-            NameTextBox.Text = FolderDialog.SelectedPath
+            FolderTextBox.Text = FolderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub SaveControlsToSettings()
         With _settingsStore
             .WorkingPath = PathTextBox.Text
-            .FolderPath = NameTextBox.Text
+            .FolderPath = FolderTextBox.Text
             .SaveItems(ItemsListView)
             .Confirm = ConfirmCheckBox.Checked
             .Enabled = EnableCheckBox.Checked
@@ -148,7 +147,7 @@ Partial Public Class frmProperty
 
     Private Sub ResetForm()
         PathTextBox.Text = ""
-        NameTextBox.Text = ""
+        FolderTextBox.Text = ""
         ResetItemList()
         SetCheckbox.UncheckAllCheckbox(GeneralTabPanel, False)
         ' This 60 survives only while IntervalNumeric is disabled. Otherwise
@@ -178,19 +177,18 @@ Partial Public Class frmProperty
         IntervalNumeric.Enabled = AutoUpdateCheckBox.Checked
     End Sub
 
-    Private Sub OnMoveUpClick(ByVal sender As Object, ByVal e As EventArgs) Handles EditButton.Click
-        ' EditButton passes False and AddButton passes True. All four item buttons are also handed
-        ' to ItemDownUpButtonStatus on selection change.
-        DownUpItem(ItemsListView, False, AddButton, EditButton)
+    Private Sub OnMoveUpClick(ByVal sender As Object, ByVal e As EventArgs) Handles MoveUpButton.Click
+        ' All four item buttons are also handed to ItemDownUpButtonStatus on selection change.
+        DownUpItem(ItemsListView, False, MoveDownButton, MoveUpButton)
         Application.DoEvents()
     End Sub
 
-    Private Sub OnMoveDownClick(ByVal sender As Object, ByVal e As EventArgs) Handles AddButton.Click
-        DownUpItem(ItemsListView, True, AddButton, EditButton)
+    Private Sub OnMoveDownClick(ByVal sender As Object, ByVal e As EventArgs) Handles MoveDownButton.Click
+        DownUpItem(ItemsListView, True, MoveDownButton, MoveUpButton)
         Application.DoEvents()
     End Sub
 
-    Private Sub OnEditItemClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
+    Private Sub OnEditItemClick(ByVal sender As Object, ByVal e As EventArgs) Handles EditItemButton.Click
         ' BeginEdit throws InvalidOperationException unless LabelEdit is True, so it is set first.
         ItemsListView.LabelEdit = True
         ' This requires at least one selected item. With none, SelectedItems(0) throws, and with
@@ -198,7 +196,7 @@ Partial Public Class frmProperty
         ItemsListView.SelectedItems(0).BeginEdit()
     End Sub
 
-    Private Sub OnDeleteItemClick(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyButton.Click
+    Private Sub OnDeleteItemClick(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteItemButton.Click
         PCL.ListViewMoveToNext.DeleteMoveToNext(ItemsListView)
     End Sub
 
@@ -217,7 +215,7 @@ Partial Public Class frmProperty
     End Sub
 
     Private Sub OnItemSelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ItemsListView.SelectedIndexChanged
-        ItemDownUpButtonStatus(ItemsListView, AddButton, EditButton, ApplyButton, ResetButton)
+        ItemDownUpButtonStatus(ItemsListView, MoveDownButton, MoveUpButton, DeleteItemButton, EditItemButton)
     End Sub
 
     Private Sub ResetItemList()
@@ -410,7 +408,7 @@ Partial Public Class frmProperty
     ''' Stores the shown version group's settings.
     ''' </summary>
     Private Sub OnSaveClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnXSaveProperty.Click
-        Select Case CDbl(_downloadPath)
+        Select Case _ieVersion
             Case 8
                 SaveControlsToSettings()
                 SaveOptionCheckboxes()
@@ -428,7 +426,7 @@ Partial Public Class frmProperty
     ''' Clears and stores the first group's settings.
     ''' </summary>
     Private Sub OnRecoverClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnXRecoverProperty.Click
-        If CDbl(_downloadPath) = 8 Then
+        If _ieVersion = 8 Then
             ResetForm()
             ResetOptionCheckboxes()
             ResetFeatureCheckboxes()

@@ -21,7 +21,7 @@ Partial Public Class frmProperty
     ''' </summary>
     Friend WithEvents btnXRecoverProperty As DevComponents.DotNetBar.ButtonX
     Friend WithEvents btnXSaveProperty As DevComponents.DotNetBar.ButtonX
-    Private _downloadPath As String
+    Private _ieVersion As Integer
     ''' <summary>
     ''' Components added to an IContainer are disposed when the container is disposed, so they need
     ''' no separate Dispose call of their own.
