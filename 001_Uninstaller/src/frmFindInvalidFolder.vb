@@ -1,5 +1,4 @@
 Imports PCL.FileOperate
-Imports PCL.NumberOperations
 Imports PCL
 
 ''' <summary>
@@ -12,7 +11,7 @@ Public Class frmFindInvalidFolder
         livInvalidProgramFilesDir.Items.Clear()
         ' A 32-bit process on 64-bit Windows gets the x86 Program Files folder here, so only that
         ' tree is scanned.
-        Dim rootDir As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles).ToString
+        Dim rootDir As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
         ScanInvalidProgramFile(rootDir, livInvalidProgramFilesDir, ToolStripStatusLabel1)
         Cursor = Cursors.Default
         ' Called directly to refresh the Go to Folder button, because clearing and refilling the

@@ -259,7 +259,6 @@ Module Module_Addons
                                     arrStr(2) = "已启用"
                                 End If
                                 arrStr(1) = CType(objRK.GetValue("ButtonText"), String)
-                                arrStr(1) = CType(objRK.GetValue("ButtonText"), String)
                                 ' Entries with no ButtonText are skipped entirely.
                                 If Not arrStr(1) = "" Then
                                     arrStr(3) = "SOFTWARE\Microsoft\Internet Explorer\Extensions"
@@ -275,12 +274,12 @@ Module Module_Addons
                                     Else
                                         ' The comparison is done in lower case, so registry casing
                                         ' does not matter.
-                                        If CLSID.ToString.ToLower = "{1fba04ee-3024-11d2-8f1f-0000f87abd16}" Then
+                                        If CLSID.ToLower = "{1fba04ee-3024-11d2-8f1f-0000f87abd16}" Then
                                             arrStr(5) = CType(objRK.GetValue("Exec", ""), String)
                                             If arrStr(5) = "" Then
                                                 arrStr(5) = GetFilePath(CType(objRK.GetValue("ClsidExtension", ""), String))
                                             End If
-                                        ElseIf CLSID.ToString.ToLower = "{e0dd6cab-2d10-11d2-8f1a-0000f87abd16}" Then
+                                        ElseIf CLSID.ToLower = "{e0dd6cab-2d10-11d2-8f1a-0000f87abd16}" Then
                                             arrStr(5) = GetFilePath(CType(objRK.GetValue("BandCLSID", ""), String))
                                         End If
                                         ' A path containing "http" anywhere counts as present
@@ -331,12 +330,12 @@ Module Module_Addons
                                     If CLSID = "" Then
                                         arrStr(6) = "否（建议删除）"
                                     Else
-                                        If CLSID.ToString.ToLower = "{1fba04ee-3024-11d2-8f1f-0000f87abd16}" Then
+                                        If CLSID.ToLower = "{1fba04ee-3024-11d2-8f1f-0000f87abd16}" Then
                                             arrStr(5) = CType(objRK.GetValue("Exec", ""), String)
                                             If arrStr(5) = "" Then
                                                 arrStr(5) = GetFilePath(CType(objRK.GetValue("ClsidExtension", ""), String))
                                             End If
-                                        ElseIf CLSID.ToString.ToLower = "{e0dd6cab-2d10-11d2-8f1a-0000f87abd16}" Then
+                                        ElseIf CLSID.ToLower = "{e0dd6cab-2d10-11d2-8f1a-0000f87abd16}" Then
                                             arrStr(5) = GetFilePath(CType(objRK.GetValue("BandCLSID", ""), String))
                                         End If
                                         If InStr(arrStr(5).ToLower, "http") = 0 AndAlso Not (System.IO.File.Exists(Environment.ExpandEnvironmentVariables(arrStr(5)))) Then
@@ -450,9 +449,7 @@ Module Module_Addons
         If listViewName.SelectedItems.Count <> 0 Then
             Dim SelectedCLSID As String = listViewName.SelectedItems(0).Text
             Dim SelectedClassName As String = listViewName.SelectedItems(0).SubItems(1).Text
-            Dim SelectedState As String = listViewName.SelectedItems(0).SubItems(2).Text
             Dim SelectedRegPath As String = listViewName.SelectedItems(0).SubItems(3).Text
-            Dim SelectedSubKey As String = listViewName.SelectedItems(0).SubItems(4).Text
             Dim SelectedFilePath As String = listViewName.SelectedItems(0).SubItems(5).Text
             Dim arrStr(1) As String
             ' Context-menu rows show only the name and the script, which is taken from column 3.
@@ -552,7 +549,6 @@ Module Module_Addons
         Dim SelectedClassName As String = listViewName.SelectedItems(0).SubItems(1).Text
         Dim SelectedState As String = listViewName.SelectedItems(0).SubItems(2).Text
         Dim SelectedRegPath As String = listViewName.SelectedItems(0).SubItems(3).Text
-        Dim SelectedSubKey As String = listViewName.SelectedItems(0).SubItems(4).Text
         Select Case listViewName.Name
             Case "livActiveX"
                 If SelectedState = "已启用" Then

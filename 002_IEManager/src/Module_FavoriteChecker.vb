@@ -6,7 +6,7 @@ Module Module_FavoriteChecker
     ''' Split needs a "-" in ProductName, or the first use of this module fails; both parts are
     ''' trimmed, so "Tools - Checker" under company "Co" gives "Software\Co\Tools\Checker".
     ''' </summary>
-    Private STRegLocation As String = "Software\" & Trim(My.Application.Info.CompanyName) & "\" & Trim(My.Application.Info.ProductName.ToString.Split("-"c)(0)) & "\" & Trim(My.Application.Info.ProductName.ToString.Split("-"c)(1))
+    Private STRegLocation As String = "Software\" & Trim(My.Application.Info.CompanyName) & "\" & Trim(My.Application.Info.ProductName.Split("-"c)(0)) & "\" & Trim(My.Application.Info.ProductName.Split("-"c)(1))
 
     ''' <summary>
     ''' Saved as numbers by position (RecycleBin = 0, InvalidURLDir = 1), so reordering members

@@ -106,9 +106,8 @@ Module Module_Property
         Public Property IE11NumRows() As Integer
             Get
                 'HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\AutoComplete
-                Dim defaultvalue As Integer = 2
                 ' A missing NumRows reads as 2.
-                Return OperateRegistry.REG_DWORD_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\AutoComplete", "NumRows", defaultvalue)
+                Return OperateRegistry.REG_DWORD_GetValue(CurrentUser, "Software\Microsoft\Internet Explorer\AutoComplete", "NumRows", 2)
             End Get
             Set(ByVal value As Integer)
                 OperateRegistry.REG_DWORD_SetValue(CurrentUser, "Software\Microsoft\Internet Explorer\AutoComplete", "NumRows", value, -2)

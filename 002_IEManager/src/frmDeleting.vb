@@ -23,8 +23,7 @@ Public Class frmDeleting
     End Sub
 
     Private Sub frmDeleting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim lvName As String = Me.listView1.Name
-        Select Case lvName
+        Select Case Me.listView1.Name
 
             ' These lists allow registry removal only. Both file options are disabled, and
             ' rbDelReg starts checked.
@@ -35,10 +34,9 @@ Public Class frmDeleting
     End Sub
 
     Private Sub btnXOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnXOK.Click
-        Dim lvName As String = Me.listView1.Name
         ' The list view's designer Name picks which registry keys are removed. A Name matching no
         ' case removes nothing from the registry, but DeleteFile still runs.
-        Select Case lvName
+        Select Case Me.listView1.Name
 
             Case "livActiveX"
                 'This code deletes all the entries under the HKEY_CURRENT_USER

@@ -6,7 +6,7 @@ Public Class frmFavoritesOption
         ' Stored values outside the designer ranges (5000–30000 ms, 1–20 threads) make these Value
         ' assignments throw.
         nudTimeOut.Value = intTimeout
-        nudThreadNum.Value = CInt(byteThreadNum)
+        nudThreadNum.Value = byteThreadNum
 
         ' Any other stored text selects the favorites folder.
         If delType = "回收站" Then

@@ -126,12 +126,11 @@ Public Class frmRepair
     End Sub
 
     Private Sub btnIENew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIENew.Click
-        Dim ex As Exception
         Me.Cursor = Windows.Forms.Cursors.WaitCursor
         Try
             ' The exception is swallowed so that the registrations below still run.
             Process.Start("iexplore.exe", "/rereg")
-        Catch ex
+        Catch
         End Try
         ProcessRegsvr("actxprxy.dll")
         ProcessRegsvr("shdocvw.dll")
@@ -144,7 +143,7 @@ Public Class frmRepair
         Try
             ' The DNS flush is best effort; its failure is ignored.
             Process.Start("cmd.exe", "/c ipconfig.exe/flushdns")
-        Catch ex
+        Catch
         End Try
         Me.Cursor = Windows.Forms.Cursors.Default
         MessageBox.Show("Repair completed, please restart computer!", "Finish", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
