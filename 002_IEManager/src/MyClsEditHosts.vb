@@ -18,7 +18,6 @@ Module Module_Hosts
             Dim StrLineData As String
             ' WriteDatFile writes with the same code page, so non-ASCII text reads back unchanged.
             Dim FileReade As New System.IO.StreamReader(HostsFile, System.Text.Encoding.Default)       '以系统默认的代码页读入
-            Dim j As Integer = 0
             While FileReade.Peek >= 0
                 StrLineData = FileReade.ReadLine
                 If StrLineData <> "" Then
@@ -57,7 +56,6 @@ Module Module_Hosts
                         NodeData(1) = ""
                     End If
                 End If
-                j += 1
             End While
             FileReade.Close()
         End Sub
@@ -139,38 +137,31 @@ Module Module_Hosts
         Public Function IsLanConnection() As Boolean
             Dim iFlags As Integer
             InternetGetConnectedState(iFlags, 0)
-            ' The literal masks in these functions equal the constants above, e.g. &H2 is
-            ' LanConnection.
-            Dim bRet As Boolean = (iFlags And &H2) <> 0
-            Return bRet
+            Return (iFlags And LanConnection) <> 0
         End Function
 
         Public Function IsModemConnection() As Boolean
             Dim iFlags As Integer
             InternetGetConnectedState(iFlags, 0)
-            Dim bRet As Boolean = (iFlags And &H1) <> 0
-            Return bRet
+            Return (iFlags And ModemConnection) <> 0
         End Function
 
         Public Function IsProxyConnection() As Boolean
             Dim iFlags As Integer
             InternetGetConnectedState(iFlags, 0)
-            Dim bRet As Boolean = (iFlags And &H4) <> 0
-            Return bRet
+            Return (iFlags And ProxyConnection) <> 0
         End Function
 
         Public Function IsConnected() As Boolean
             Dim iFlags As Integer = 0
             ' Only the return value counts here; the flags are ignored.
-            Dim bRet As Boolean = (InternetGetConnectedState(iFlags, 0) <> 0)
-            Return bRet
+            Return InternetGetConnectedState(iFlags, 0) <> 0
         End Function
 
         Public Function IsRasInstalled() As Boolean
             Dim iFlags As Integer
             InternetGetConnectedState(iFlags, 0)
-            Dim bRet As Boolean = (iFlags And &H10) <> 0
-            Return bRet
+            Return (iFlags And RasInstalled) <> 0
         End Function
 
         Public Function ConnectionTypeMsg() As String
@@ -179,25 +170,25 @@ Module Module_Hosts
             ' Flags are reported only when the call succeeds. Each set bit adds its own line, e.g.
             ' flags &H42 give the configured line and the LAN line.
             If InternetGetConnectedState(iFlags, 0) <> 0 Then
-                If (iFlags And &H40) <> 0 Then
+                If (iFlags And InternetConnectionIsConfigured) <> 0 Then
                     strMsg = strMsg + "已经配置了Internet连接." & Environment.NewLine
                 End If
-                If (iFlags And &H2) <> 0 Then
+                If (iFlags And LanConnection) <> 0 Then
                     strMsg = strMsg + "经由局域网连接Internet." & Environment.NewLine
                 End If
-                If (iFlags And &H4) <> 0 Then
+                If (iFlags And ProxyConnection) <> 0 Then
                     strMsg = strMsg + ", 通过代理服务器连接." & Environment.NewLine
                 End If
-                If (iFlags And &H1) <> 0 Then
+                If (iFlags And ModemConnection) <> 0 Then
                     strMsg = strMsg + "拨号上Internet." & Environment.NewLine
                 End If
-                If (iFlags And &H20) <> 0 Then
+                If (iFlags And InternetIsOffline) <> 0 Then
                     strMsg = strMsg + "当前已断开Internet连接." & Environment.NewLine
                 End If
-                If (iFlags And &H8) <> 0 Then
+                If (iFlags And ModemConnectionIsBusy) <> 0 Then
                     strMsg = strMsg & "Modem忙,没有连接上Internet." & Environment.NewLine
                 End If
-                If (iFlags And &H10) <> 0 Then
+                If (iFlags And RasInstalled) <> 0 Then
                     strMsg = strMsg + "本地系统已经安装了远程访问服务." & Environment.NewLine
                 End If
             Else
