@@ -24,18 +24,11 @@ Partial Public Class frmProperty
 
     'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Disposing is True only on an explicit Dispose call, not from the finalizer. Managed
-        ' components are released only then, because during finalization they may already have
-        ' been collected.
         If disposing Then
-            ' The component container can be Nothing when the form holds no components that need
-            ' one, so it is checked before use.
             If Not (_components Is Nothing) Then
                 _components.Dispose()
             End If
         End If
-        ' The base call runs in both cases, so the window handle and child controls are released
-        ' even when there is no component container.
         MyBase.Dispose(disposing)
     End Sub
     Friend WithEvents FolderDialog As System.Windows.Forms.FolderBrowserDialog

@@ -1,12 +1,6 @@
 Partial Public Class frmProperty
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Fields declared WithEvents can be named in Handles clauses, so renaming or removing one
-    ''' breaks, at compile time, every handler that names it. Assigning a different control to one
-    ''' of these fields moves those handlers to the new control and detaches them from the old one.
-    ''' Friend access lets any code in this assembly read or change these controls directly.
-    ''' </summary>
     Friend WithEvents SettingsGroup1 As System.Windows.Forms.GroupBox
     Friend WithEvents OptionCheck1 As System.Windows.Forms.CheckBox
     Friend WithEvents OptionCheck2 As System.Windows.Forms.CheckBox
@@ -53,11 +47,6 @@ Partial Public Class frmProperty
     Friend WithEvents InputTextBox As System.Windows.Forms.TextBox
     Friend WithEvents CaptionLabel1 As System.Windows.Forms.Label
     Friend WithEvents SettingsGroup7 As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' NumericUpDown.Value is a Decimal kept within Minimum and Maximum, and setting it outside
-    ''' that range throws ArgumentOutOfRangeException, so an integer setting needs a conversion and
-    ''' a range check before it is assigned.
-    ''' </summary>
     Friend WithEvents ValueNumeric1 As System.Windows.Forms.NumericUpDown
     Friend WithEvents OptionCheck29 As System.Windows.Forms.CheckBox
     Friend WithEvents OptionCheck30 As System.Windows.Forms.CheckBox
@@ -65,10 +54,6 @@ Partial Public Class frmProperty
     Friend WithEvents OptionCheck32 As System.Windows.Forms.CheckBox
     Friend WithEvents CaptionLabel2 As System.Windows.Forms.Label
     Friend WithEvents OptionCheck33 As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' Value here is also a Decimal held between this control's own Minimum and Maximum, and that
-    ''' range is set separately from ValueNumeric1's.
-    ''' </summary>
     Friend WithEvents ValueNumeric2 As System.Windows.Forms.NumericUpDown
     Friend WithEvents OptionCheck34 As System.Windows.Forms.CheckBox
     Friend WithEvents ContentPanel2 As System.Windows.Forms.Panel

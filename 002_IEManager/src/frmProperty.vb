@@ -6,37 +6,13 @@ Partial Public Class frmProperty
     Inherits System.Windows.Forms.Form
 
     Private _settingsStore As Global.IEManager.Resources.Settings.PreferenceStore
-    ''' <summary>
-    ''' Int16 holds -32768 to 32767. With Visual Basic's default integer overflow checking, storing
-    ''' a wider value outside that range throws OverflowException instead of wrapping.
-    ''' </summary>
     Private _pageIndex As Int16
     Private _currentPath As String
-    ''' <summary>
-    ''' Every control below is Friend WithEvents. A handler bound with a Handles clause follows the
-    ''' field, not the control object. Assigning a different control to the field detaches the
-    ''' handlers from the old control and attaches them to the new one. Assigning Nothing leaves
-    ''' those handlers bound to nothing. Friend makes each control reachable from anywhere in the
-    ''' assembly, not only from this form.
-    ''' </summary>
     Friend WithEvents btnXRecoverProperty As DevComponents.DotNetBar.ButtonX
     Friend WithEvents btnXSaveProperty As DevComponents.DotNetBar.ButtonX
     Private _ieVersion As Integer
-    ''' <summary>
-    ''' Components added to an IContainer are disposed when the container is disposed, so they need
-    ''' no separate Dispose call of their own.
-    ''' </summary>
     Private _components As System.ComponentModel.IContainer
-    ''' <summary>
-    ''' FolderBrowserDialog keeps SelectedPath between ShowDialog calls and leaves it unchanged on
-    ''' Cancel. Read it only when ShowDialog returns DialogResult.OK, or a cancelled dialog yields
-    ''' the folder picked the previous time.
-    ''' </summary>
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
-    ''' <summary>
-    ''' OpenFileDialog likewise keeps FileName from the previous call and leaves it unchanged on
-    ''' Cancel. Check for DialogResult.OK before using it.
-    ''' </summary>
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents TabControl1 As DevComponents.DotNetBar.TabControl
     Friend WithEvents TabCPIE8Property1 As DevComponents.DotNetBar.TabControlPanel
@@ -69,11 +45,6 @@ Partial Public Class frmProperty
     Friend WithEvents btnMultiMainPageAdd As System.Windows.Forms.Button
     Friend WithEvents btnMultiMainPageDown As System.Windows.Forms.Button
     Friend WithEvents btnMultiMainPageUP As System.Windows.Forms.Button
-    ''' <summary>
-    ''' ListView.Items keeps the order in which items were added or inserted, so moving an entry up
-    ''' or down means removing it and inserting it at the new index. SelectedItems is empty when
-    ''' nothing is selected, so reading SelectedItems(0) needs a Count check first.
-    ''' </summary>
     Friend WithEvents livIE8HomePage As System.Windows.Forms.ListView
     Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
     Friend WithEvents Label4 As System.Windows.Forms.Label
@@ -85,13 +56,6 @@ Partial Public Class frmProperty
     Friend WithEvents chkIE8DisableWarnOnClose As System.Windows.Forms.CheckBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents chkIE8PopupsUseNewTab As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' NumericUpDown.Value is a Decimal and must stay between Minimum and Maximum. Assigning a
-    ''' value outside that range throws ArgumentOutOfRangeException, so a restored value has to be
-    ''' brought into range before it is assigned. Converting Value with CInt or CShort rounds half
-    ''' to even, so 2.5 becomes 2 and 3.5 becomes 4. The same rules hold for every nud field in this
-    ''' form.
-    ''' </summary>
     Friend WithEvents nudTabShutdownDelay As System.Windows.Forms.NumericUpDown
     Friend WithEvents chkTabShutdownDelay As System.Windows.Forms.CheckBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
@@ -303,11 +267,6 @@ Partial Public Class frmProperty
     Friend WithEvents chbIE10Security_zones_map_edit As System.Windows.Forms.CheckBox
     Friend WithEvents grbIE10FavoritesBar As System.Windows.Forms.GroupBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' When nothing is chosen, SelectedIndex is -1 and SelectedItem is Nothing. With the DropDown
-    ''' style, Text can hold a value that is not in the list, so SelectedIndex and Text can
-    ''' disagree.
-    ''' </summary>
     Friend WithEvents cbIE10FavoritesBarWidth As System.Windows.Forms.ComboBox
     Friend WithEvents grbIE9FavoritesBar As System.Windows.Forms.GroupBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
