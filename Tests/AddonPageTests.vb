@@ -30,7 +30,7 @@ Public Class AddonPageTests
         Assert.Equal(Color.Red, Find(page.livBHOs, lost).ForeColor)
         Assert.Equal({lost, "Test bar", "已启用", ToolbarPath, lost, "/no/such.dll", "否（建议删除）"}, Cells(page.livToolbars, lost))
         Choose(page.livBHOsTab, page.livBHOs, bho)
-        Dim details = page.livExponent.Items.Cast(Of ListViewItem).ToDictionary(Function(i) i.Text, Function(i) i.SubItems(1).Text)
+        Dim details = page.livDetails.Items.Cast(Of ListViewItem).ToDictionary(Function(i) i.Text, Function(i) i.SubItems(1).Text)
         Assert.Equal(bho, details("类ID号"))
         Assert.Equal(dll, details("文件"))
         IO.File.Delete(dll)

@@ -362,7 +362,7 @@ Module Module_Addons
                     Next
                 ' Context-menu rows use a different column layout from the other lists. Column 0
                 ' is the entry name, 1 the state, 2 the parent registry path and 3 the default
-                ' value of the entry's key. SetDisableOrEnable and GetExponent both read these
+                ' value of the entry's key. SetDisableOrEnable and GetDetails both read these
                 ' shifted columns.
                 Case "livContextMenu"
                     objRK = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\MenuExt")
@@ -444,8 +444,8 @@ Module Module_Addons
     ''' Fills the detail list with label/value pairs for the first selected row. Each pair sits in
     ''' its own Try, so a missing file or missing version info drops only the rows that need it.
     ''' </summary>
-    Public Sub GetExponent(ByVal listViewName As ListView, ByVal ExponentListViewName As ListView)
-        ExponentListViewName.Items.Clear()
+    Public Sub GetDetails(ByVal listViewName As ListView, ByVal DetailsListViewName As ListView)
+        DetailsListViewName.Items.Clear()
         If listViewName.SelectedItems.Count <> 0 Then
             Dim SelectedCLSID As String = listViewName.SelectedItems(0).Text
             Dim SelectedClassName As String = listViewName.SelectedItems(0).SubItems(1).Text
@@ -467,31 +467,31 @@ Module Module_Addons
                 Try
                     arrStr(1) = SelectedCLSID
                     arrStr(0) = "类ID号"
-                    AddLivItem(arrStr, ExponentListViewName)
+                    AddLivItem(arrStr, DetailsListViewName)
                 Catch
                 End Try
                 Try
                     arrStr(1) = SelectedClassName
                     arrStr(0) = "插件名称"
-                    AddLivItem(arrStr, ExponentListViewName)
+                    AddLivItem(arrStr, DetailsListViewName)
                 Catch
                 End Try
                 Try
                     arrStr(1) = ObjFile.CompanyName
                     arrStr(0) = "发行商"
-                    AddLivItem(arrStr, ExponentListViewName)
+                    AddLivItem(arrStr, DetailsListViewName)
                 Catch
                 End Try
                 Try
                     arrStr(1) = SelectedFilePath
                     arrStr(0) = "文件"
-                    AddLivItem(arrStr, ExponentListViewName)
+                    AddLivItem(arrStr, DetailsListViewName)
                 Catch
                 End Try
                 Try
                     arrStr(1) = ObjFile.FileVersion
                     arrStr(0) = "版本"
-                    AddLivItem(arrStr, ExponentListViewName)
+                    AddLivItem(arrStr, DetailsListViewName)
                 Catch
                 End Try
                 Try
@@ -501,7 +501,7 @@ Module Module_Addons
                     ' drops this row.
                     arrStr(1) = Format(fileinfo.Length, "###,###,##0")
                     arrStr(0) = "大小（字节）"
-                    AddLivItem(arrStr, ExponentListViewName)
+                    AddLivItem(arrStr, DetailsListViewName)
                 Catch
                 End Try
                 Try
@@ -509,26 +509,26 @@ Module Module_Addons
                     ' UTC, not local time.
                     arrStr(1) = fileinfo.CreationTimeUtc
                     arrStr(0) = "创建日期"
-                    AddLivItem(arrStr, ExponentListViewName)
+                    AddLivItem(arrStr, DetailsListViewName)
                 Catch
                 End Try
                 Try
                     arrStr(1) = ObjFile.Language
                     arrStr(0) = "语言"
-                    AddLivItem(arrStr, ExponentListViewName)
+                    AddLivItem(arrStr, DetailsListViewName)
                 Catch
                 End Try
             Else
                 Try
                     arrStr(1) = SelectedCLSID
                     arrStr(0) = "右键名称"
-                    AddLivItem(arrStr, ExponentListViewName)
+                    AddLivItem(arrStr, DetailsListViewName)
                 Catch
                 End Try
                 Try
                     arrStr(1) = SelectedRegPath
                     arrStr(0) = "脚本"
-                    AddLivItem(arrStr, ExponentListViewName)
+                    AddLivItem(arrStr, DetailsListViewName)
                 Catch
                 End Try
             End If

@@ -17,7 +17,7 @@ Module Module_Plugin
     ''' <summary>
     ''' Fills the given list with one row per entry. The columns are: 0 the bare CLSID, 1 the
     ''' display name, 2 the status text, 3 the parent registry path, 4 the key or value name exactly
-    ''' as stored (with any leading "-"), 5 the file path, 6 "usual" or "unusual". GetExponent and
+    ''' as stored (with any leading "-"), 5 the file path, 6 "usual" or "unusual". GetDetails and
     ''' SetDisableOrEnable read rows back by these positions.
     ''' </summary>
     Public Sub GetItems(ByVal listViewName As ListView)
@@ -497,8 +497,8 @@ Module Module_Plugin
     ''' Rebuilds the two-column details list (label, value) for the first selected row of
     ''' listViewName. With no selection the details list is left empty.
     ''' </summary>
-    Public Sub GetExponent(ByVal listViewName As ListView, ByVal ExponentListViewName As ListView)
-        ExponentListViewName.Items.Clear()
+    Public Sub GetDetails(ByVal listViewName As ListView, ByVal DetailsListViewName As ListView)
+        DetailsListViewName.Items.Clear()
         If listViewName.SelectedItems.Count = 0 Then Exit Sub
         Dim strName As String = listViewName.SelectedItems(0).Text
         Dim strGUID As String = listViewName.SelectedItems(0).SubItems(1).Text
@@ -524,31 +524,31 @@ Module Module_Plugin
             Try
                 arrSubItems(1) = strName
                 arrSubItems(0) = "对象名字"
-                AddLivItem(arrSubItems, ExponentListViewName)
+                AddLivItem(arrSubItems, DetailsListViewName)
             Catch
             End Try
             Try
                 arrSubItems(1) = strGUID
                 arrSubItems(0) = "类唯一标识符"
-                AddLivItem(arrSubItems, ExponentListViewName)
+                AddLivItem(arrSubItems, DetailsListViewName)
             Catch
             End Try
             Try
                 arrSubItems(1) = myFileVersionInfo.CompanyName
                 arrSubItems(0) = "公司名字"
-                AddLivItem(arrSubItems, ExponentListViewName)
+                AddLivItem(arrSubItems, DetailsListViewName)
             Catch
             End Try
             Try
                 arrSubItems(1) = strFilePath
                 arrSubItems(0) = "文件路径 "
-                AddLivItem(arrSubItems, ExponentListViewName)
+                AddLivItem(arrSubItems, DetailsListViewName)
             Catch
             End Try
             Try
                 arrSubItems(1) = myFileVersionInfo.FileVersion
                 arrSubItems(0) = "文件版本"
-                AddLivItem(arrSubItems, ExponentListViewName)
+                AddLivItem(arrSubItems, DetailsListViewName)
             Catch
             End Try
             Try
@@ -557,7 +557,7 @@ Module Module_Plugin
                 Dim fileInfo As New FileInfo(strFilePath)
                 arrSubItems(1) = FormatUnit.GetFormatedByte(fileInfo.Length)
                 arrSubItems(0) = "文件大小"
-                AddLivItem(arrSubItems, ExponentListViewName)
+                AddLivItem(arrSubItems, DetailsListViewName)
             Catch
             End Try
             Try
@@ -566,26 +566,26 @@ Module Module_Plugin
                 ' without the size row. The date is converted to text using the current culture.
                 arrSubItems(1) = fileInfo.CreationTimeUtc
                 arrSubItems(0) = "创建时间"
-                AddLivItem(arrSubItems, ExponentListViewName)
+                AddLivItem(arrSubItems, DetailsListViewName)
             Catch
             End Try
             Try
                 arrSubItems(1) = myFileVersionInfo.Language
                 arrSubItems(0) = "语言"
-                AddLivItem(arrSubItems, ExponentListViewName)
+                AddLivItem(arrSubItems, DetailsListViewName)
             Catch
             End Try
         Else
             Try
                 arrSubItems(1) = strName
                 arrSubItems(0) = "名称"
-                AddLivItem(arrSubItems, ExponentListViewName)
+                AddLivItem(arrSubItems, DetailsListViewName)
             Catch
             End Try
             Try
                 arrSubItems(1) = strPath
                 arrSubItems(0) = "键值"
-                AddLivItem(arrSubItems, ExponentListViewName)
+                AddLivItem(arrSubItems, DetailsListViewName)
             Catch
             End Try
         End If

@@ -88,9 +88,9 @@ Partial Class frmPlugin
         Me.ContextMenuColumn2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ContextMenuColumn3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ContextMenuColumn4 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.livExponent = New System.Windows.Forms.ListView()
-        Me.ExponentItemColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.ExponentValueColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.livDetails = New System.Windows.Forms.ListView()
+        Me.DetailsItemColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.DetailsValueColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.btnDisableEnable = New DevComponents.DotNetBar.ButtonX()
         Me.btnDelete = New DevComponents.DotNetBar.ButtonX()
         CType(Me.AddonTabs, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -539,26 +539,26 @@ Partial Class frmPlugin
         Me.ContextMenuColumn4.Text = "Script"
         Me.ContextMenuColumn4.Width = 220
         '
-        'livExponent
+        'livDetails
         '
-        Me.livExponent.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ExponentItemColumn, Me.ExponentValueColumn})
-        Me.livExponent.FullRowSelect = True
-        Me.livExponent.Location = New System.Drawing.Point(0, 306)
-        Me.livExponent.Name = "livExponent"
-        Me.livExponent.Size = New System.Drawing.Size(663, 168)
-        Me.livExponent.TabIndex = 1
-        Me.livExponent.UseCompatibleStateImageBehavior = False
-        Me.livExponent.View = System.Windows.Forms.View.Details
+        Me.livDetails.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.DetailsItemColumn, Me.DetailsValueColumn})
+        Me.livDetails.FullRowSelect = True
+        Me.livDetails.Location = New System.Drawing.Point(0, 306)
+        Me.livDetails.Name = "livDetails"
+        Me.livDetails.Size = New System.Drawing.Size(663, 168)
+        Me.livDetails.TabIndex = 1
+        Me.livDetails.UseCompatibleStateImageBehavior = False
+        Me.livDetails.View = System.Windows.Forms.View.Details
         '
-        'ExponentItemColumn
+        'DetailsItemColumn
         '
-        Me.ExponentItemColumn.Text = "Item"
-        Me.ExponentItemColumn.Width = 120
+        Me.DetailsItemColumn.Text = "Item"
+        Me.DetailsItemColumn.Width = 120
         '
-        'ExponentValueColumn
+        'DetailsValueColumn
         '
-        Me.ExponentValueColumn.Text = "Value"
-        Me.ExponentValueColumn.Width = 520
+        Me.DetailsValueColumn.Text = "Value"
+        Me.DetailsValueColumn.Width = 520
         '
         'btnDisableEnable
         '
@@ -591,7 +591,7 @@ Partial Class frmPlugin
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Controls.Add(Me.btnDelete)
         Me.Controls.Add(Me.btnDisableEnable)
-        Me.Controls.Add(Me.livExponent)
+        Me.Controls.Add(Me.livDetails)
         Me.Controls.Add(Me.AddonTabs)
         Me.Name = "frmPlugin"
         CType(Me.AddonTabs, System.ComponentModel.ISupportInitialize).EndInit()
@@ -675,9 +675,9 @@ Partial Class frmPlugin
     Friend WithEvents ContextMenuColumn2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ContextMenuColumn3 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ContextMenuColumn4 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents livExponent As System.Windows.Forms.ListView
-    Friend WithEvents ExponentItemColumn As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ExponentValueColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents livDetails As System.Windows.Forms.ListView
+    Friend WithEvents DetailsItemColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents DetailsValueColumn As System.Windows.Forms.ColumnHeader
     Friend WithEvents btnDisableEnable As DevComponents.DotNetBar.ButtonX
     Friend WithEvents btnDelete As DevComponents.DotNetBar.ButtonX
 End Class

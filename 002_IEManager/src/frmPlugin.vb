@@ -24,7 +24,7 @@ Public Class frmPlugin
 
     Private Sub ShowDetails() Handles AddonTabs.SelectedTabChanged, livActiveX.SelectedIndexChanged, livBHOs.SelectedIndexChanged, livToolbars.SelectedIndexChanged,
                                       livBands.SelectedIndexChanged, livButtons.SelectedIndexChanged, livMenus.SelectedIndexChanged, livContextMenu.SelectedIndexChanged
-        GetExponent(CurrentList(), livExponent)
+        GetDetails(CurrentList(), livDetails)
     End Sub
 
     Private Sub btnDisableEnable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDisableEnable.Click
