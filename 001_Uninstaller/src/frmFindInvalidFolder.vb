@@ -17,7 +17,7 @@ Public Class frmFindInvalidFolder
         ' Called directly to refresh the Go to Folder button, because clearing and refilling the
         ' list leaves nothing selected.
         livInvalidProgramFilesDir_SelectedIndexChanged(Nothing, Nothing)
-        proListView(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
+        UpdateButtons(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------
     Private Sub btnOpenFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenFolder.Click
@@ -33,14 +33,14 @@ Public Class frmFindInvalidFolder
         For Each item As ListViewItem In livInvalidProgramFilesDir.Items
             item.Checked = True
         Next
-        proListView(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
+        UpdateButtons(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------
     Private Sub btnDeselectAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeselectAll.Click
         For Each item As ListViewItem In livInvalidProgramFilesDir.Items
             item.Checked = False
         Next
-        proListView(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
+        UpdateButtons(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
@@ -73,7 +73,7 @@ Public Class frmFindInvalidFolder
         Me.Activate()
         If livInvalidProgramFilesDir.CheckedItems.Count = 0 Then ToolStripStatusLabel1.Text = "Selectd Folders have been removed!"
         livInvalidProgramFilesDir_SelectedIndexChanged(Nothing, Nothing)
-        proListView(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
+        UpdateButtons(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------
     Private Sub livScanReg_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles livInvalidProgramFilesDir.ColumnClick
@@ -84,9 +84,9 @@ Public Class frmFindInvalidFolder
         ' ItemCheck fires before the state changes, so CheckedItems.Count is still the old count.
         ' For example, with 5 items and 2 checked, unchecking one passes 1.
         If e.CurrentValue = CheckState.Checked Then
-            proListView(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count - 1)
+            UpdateButtons(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count - 1)
         Else
-            proListView(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count + 1)
+            UpdateButtons(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count + 1)
         End If
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------
@@ -98,7 +98,7 @@ Public Class frmFindInvalidFolder
         End If
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------
-    Private Sub proListView(ByVal itemCounts As Integer, ByVal checkedItemCounts As Integer)
+    Private Sub UpdateButtons(ByVal itemCounts As Integer, ByVal checkedItemCounts As Integer)
         'No item counter actions
         If itemCounts = 0 Then
             btnSelectAll.Enabled = False : btnDeselectAll.Enabled = False : btnDelete.Enabled = False

@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 
 Public Class frmDeleting
     Public Shared objFrmAddons As frmPlugin
-    Private listView1 As ListView
+    Private addonList As ListView
 
     Private SubKeyName As String
     Private EndSubKeyName As String
@@ -15,7 +15,7 @@ Public Class frmDeleting
         InitializeComponent()
 
         ' InitializeComponent() 호출 뒤에 초기화 코드를 추가하십시오.
-        listView1 = listViewName
+        addonList = listViewName
         Me.SubKeyName = SubKeyName
         Me.EndSubKeyName = EndSubKeyName
         Me.CLSName = CLSName
@@ -23,7 +23,7 @@ Public Class frmDeleting
     End Sub
 
     Private Sub frmDeleting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Select Case Me.listView1.Name
+        Select Case Me.addonList.Name
 
             ' These lists allow registry removal only. Both file options are disabled, and
             ' rbDelReg starts checked.
@@ -36,7 +36,7 @@ Public Class frmDeleting
     Private Sub btnXOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnXOK.Click
         ' The list view's designer Name picks which registry keys are removed. A Name matching no
         ' case removes nothing from the registry, but DeleteFile still runs.
-        Select Case Me.listView1.Name
+        Select Case Me.addonList.Name
 
             Case "livActiveX"
                 'This code deletes all the entries under the HKEY_CURRENT_USER

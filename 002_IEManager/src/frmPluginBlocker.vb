@@ -10,7 +10,7 @@ Public Class frmPluginBlocker
         addons.GetAddons(Me.PluginList)
         ' Runs after the list is filled because the count reads each item's Tag, and sets the
         ' label at load rather than only on a tab change.
-        TabControl1_SelectedTabChanged(CategoryTabs.SelectedTab)
+        ShowCounts(CategoryTabs.SelectedTab)
         HelpBalloon.SetBalloonCaption(HelpPicture, "Tips:")
         HelpBalloon.SetBalloonText(HelpPicture, "Double-click on any profile in the list above to edit the values for that profile.")
         AddHandler HelpBalloon.BalloonDisplaying, AddressOf BalloonTip_BalloonDisplaying
@@ -62,30 +62,30 @@ Public Class frmPluginBlocker
                     End Try
                 Next
             End If
-            TabControl1_SelectedTabChanged(Me.CategoryTabs.SelectedTab)
+            ShowCounts(Me.CategoryTabs.SelectedTab)
         End If
         ' Shown even when the list is empty or another tab is selected.
         MessageBox.Show("Done Processing.", My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
     End Sub
 
     Private Sub TabControl1_SelectedTabChanged(ByVal sender As System.Object, ByVal e As DevComponents.DotNetBar.TabStripTabChangedEventArgs) Handles CategoryTabs.SelectedTabChanged
-        TabControl1_SelectedTabChanged(e.NewTab)
+        ShowCounts(e.NewTab)
     End Sub
 
-    Private Sub TabControl1_SelectedTabChanged(ByVal TabSelected As TabItem)
-        Dim numFixes As Integer
+    Private Sub ShowCounts(ByVal TabSelected As TabItem)
+        Dim numBlocked As Integer
         Try
             If TabSelected Is PluginsTab Then
                 For Each IT As ListViewItem In Me.PluginList.Items
                     ' Only Tags are counted, so checks that have not been saved do not change this
                     ' total.
                     If IT.Tag = "Blocked" Then
-                        numFixes += 1
+                        numBlocked += 1
                     End If
                 Next
                 ' For example, 12 items with 3 tagged Blocked gives "A total of 12 items were
                 ' found, of which 3 are set to be blocked from running."
-                Me.CountsLabel.Text = "A total of " & Me.PluginList.Items.Count & " items were found, of which " & numFixes & " are set to be blocked from running."
+                Me.CountsLabel.Text = "A total of " & Me.PluginList.Items.Count & " items were found, of which " & numBlocked & " are set to be blocked from running."
             End If
         Catch ex As Exception
         End Try

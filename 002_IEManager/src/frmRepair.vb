@@ -3,11 +3,11 @@ Public Class frmRepair
     Dim ObjMyClsIE As New Module_Property.MyClsIE
 
     Private Sub frmRepair_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        initFix1()
-        initFix2()
+        initIEVersion()
+        initBlockXBM()
     End Sub
 
-    Private Sub initFix1()
+    Private Sub initIEVersion()
         txtIEVer.Text = ObjMyClsIE.IEVersion
         Select Case txtIEVer.Text
             Case "7.0.5730.11"
@@ -108,7 +108,7 @@ Public Class frmRepair
 
     Private Sub btnIENotIsInstalled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIENotIsInstalled.Click
         ' The button caption doubles as the toggle state. It must match the strings set in
-        ' initFix1 exactly, or every click takes the Else branch.
+        ' initIEVersion exactly, or every click takes the Else branch.
         If btnIENotIsInstalled.Text = "Change to not installed status" Then
             btnIENotIsInstalled.Text = "Restore to installed status"
             ObjMyClsIE.IENotIsInstalled = True
@@ -120,7 +120,7 @@ Public Class frmRepair
         End If
     End Sub
 
-    Private Sub initFix2()
+    Private Sub initBlockXBM()
         ' This form only ever sets BlockXBM to True, so once it is on the button stays disabled.
         btnBlockXBM.Enabled = Not ObjMyClsIE.BlockXBM
     End Sub
@@ -162,16 +162,16 @@ Public Class frmRepair
         Try
             ' OpenSubKey returns Nothing for an unregistered extension, so GetValue throws and the
             ' catch reports failure. The empty default turns a missing default value into "".
-            Dim subStr As String = CType(Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(fileType).GetValue("", ""), String)
+            Dim progID As String = CType(Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(fileType).GetValue("", ""), String)
             ' If the extension has no default value, nothing is written and the function returns
             ' False.
-            If Not subStr = "" Then
+            If Not progID = "" Then
                 ' The flag goes on the key named by the extension's default value, not on the
                 ' extension key itself. CreateSubKey needs write access to HKCR, and a denial
                 ' lands in the catch.
-                Microsoft.Win32.Registry.ClassesRoot.CreateSubKey(subStr).SetValue("EditFlags", 0)
+                Microsoft.Win32.Registry.ClassesRoot.CreateSubKey(progID).SetValue("EditFlags", 0)
             End If
-            Return subStr <> ""
+            Return progID <> ""
         Catch ex As Exception
             Return False
         End Try
