@@ -26,8 +26,8 @@ Module Module_Property
 
         Private Sub MultiLanguage()
             ' Under Traditional Chinese the lookup is skipped and strStopClearingPassword and
-            ' strStopClearingHistory keep their initial values. Every other language takes texts 2600
-            ' and 2601.
+            ' strStopClearingHistory keep their initial values. Every other language takes texts
+            ' 2600 and 2601.
             If W10MPCL.MultiLanguage.CurrentLanguage <> W10MPCL.MultiLanguage.LanguageType.Traditional_Chinese.ToString Then
                 W10MPCL.MultiLanguage.StringUpdateLangText(strStopClearingPassword, 2600)
                 W10MPCL.MultiLanguage.StringUpdateLangText(strStopClearingHistory, 2601)
